@@ -449,7 +449,7 @@ err:
             Dim BOX1 As Integer
             BOX1 = MsgBox("残り本数がありません。" & vbCrLf & "データをクリアしてください！" & vbCrLf & "ソフトを終了します。", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "終了")
             FcEnd = True    'フラグ終了
-            Me.Close()
+            BeginInvoke(New MethodInvoker(AddressOf Close))    'Load中は表示後に閉じる
             Exit Sub
         End If
     End Sub

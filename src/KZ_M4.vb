@@ -264,7 +264,7 @@ SLT_NM_START:
             kzmain.DataRead()
             If kzmain.Zansuu <= 0 Then
                 IRET = MsgBox("残り本数がありません。" & vbCrLf & "データをクリアしてください！" & vbCrLf & "ソフトを終了します。", MsgBoxStyle.Information, "終了")
-                Me.Close()
+                BeginInvoke(New MethodInvoker(AddressOf Close))    'Load中は表示後に閉じる
             End If
             Randomize()
             ' Random start frame from 0 to Kind - 1.

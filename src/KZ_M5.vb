@@ -282,7 +282,7 @@ Public Class KZ_M5
             If Zansuu <= 0 Then
                 Dim MesNo As Long
                 MesNo = MsgBox("残り本数がありません。" & vbCrLf & "データをクリアしてください！" & vbCrLf & "ソフトを終了します。", MsgBoxStyle.Information, "終了")
-                Me.Close()
+                BeginInvoke(New MethodInvoker(AddressOf Close))    'Load中は表示後に閉じる
             End If
 
             Randomize()
@@ -345,7 +345,7 @@ Public Class KZ_M5
 
             End If
 
-            Me.Close()
+            BeginInvoke(New MethodInvoker(AddressOf Close))    'Load中は表示後に閉じる
 
         End If
         If FlgTst5 = True Then

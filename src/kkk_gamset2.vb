@@ -134,7 +134,7 @@ JP_ERR:
         Try
             Dim SAVE_PNAME As String = ""
             ' Writes drmwork.bmp next to the executable, replacing any earlier file.
-            SAVE_PNAME = My.Application.Info.DirectoryPath & "\" & "drmwork.bmp"
+            SAVE_PNAME = IO.Path.Combine(My.Application.Info.DirectoryPath, "drmwork.bmp")
             PICBOX.Image.Save(SAVE_PNAME, System.Drawing.Imaging.ImageFormat.Bmp)
         Catch ex As System.Exception
             Dim ii As Int64

@@ -56,9 +56,9 @@ Public Class kmenu
             FileNumber = MsgBox("環境設定ファイルが見つかりません!" & vbNewLine &
                                 "新規に作成します。", MsgBoxStyle.Exclamation, "環境ファイルがない")
             ' Default settings are set up here before the reads below, so a first run still has
-            ' data to load.
-            KanriInit()
+            ' data to load. The draw data comes first: KanriInit's drum dialogs read it.
             DataInit()
+            KanriInit()
         End If
         ' Cleared before KanriRead so that only the loaded settings can turn trial mode on; LB6
         ' below shows the result.
@@ -85,8 +85,8 @@ Public Class kmenu
 
             FileNumber = MsgBox(Midasitext & vbNewLine & Honbuntext,
                                 MsgBoxStyle.Information, "くじらだライト")
-            KanriInit()
             DataInit()
+            KanriInit()
             CL_KEISAN_SOK()
             LogClr()
             DataSet()

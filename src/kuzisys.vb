@@ -9,6 +9,22 @@ Module kuzisys
     Public WinDrvSpc As Decimal
     Public DemID As String
     Public KZNO As String
+    'WMIから取得した識別情報
+    Public SK_DiskSize As String
+    Public SK_DiskSerial As String
+    Public SK_Pname As String
+    Public SK_Pid As String
+    Public SK_BoadPrd As String
+    Public SK_BoadVer As String
+    Public SK_OSVER As String
+    Public SK_OSInstDate As String
+    Public SK_OSSerial As String
+    Public SK_Model As String
+    Public SK_Memry As String
+    Public SK_CID1 As String
+    Public SK_CID2 As String
+    Public CK_Ositch1 As Boolean    'OSバージョン一致
+    Public CK_Ositch2 As Boolean    'コンピュータ名一致
     Public nStart, nEnd As Long
     Public Declare Function timeGetTime Lib "winmm.dll" () As Long
     ''' <summary>
@@ -48,6 +64,75 @@ Module kuzisys
             GetString = s
         End If
     End Function
+    'windows情報取得（取得できない項目は空のまま）
+    Public Sub Get_WMI()
+        SK_OSVER = WmiGet("Win32_OperatingSystem", "Version")
+        SK_OSSerial = WmiGet("Win32_OperatingSystem", "SerialNumber")
+        SK_OSInstDate = WmiGet("Win32_OperatingSystem", "InstallDate")
+        SK_Pname = WmiGet("Win32_Processor", "Name")
+        SK_Pid = WmiGet("Win32_Processor", "ProcessorId")
+        SK_BoadPrd = WmiGet("Win32_BaseBoard", "Product")
+        SK_BoadVer = WmiGet("Win32_BaseBoard", "Version")
+        SK_DiskSize = WmiGet("Win32_DiskDrive", "Size")
+        SK_DiskSerial = WmiGet("Win32_DiskDrive", "SerialNumber")
+        SK_Model = WmiGet("Win32_ComputerSystem", "Model")
+        SK_Memry = WmiGet("Win32_ComputerSystem", "TotalPhysicalMemory")
+        SK_CID1 = WmiGet("Win32_ComputerSystemProduct", "UUID")
+        SK_CID2 = WmiGet("Win32_BIOS", "SerialNumber")
+        CK_Ositch1 = (SK_OSVER = Environment.OSVersion.Version.ToString())
+        CK_Ositch2 = (WmiGet("Win32_ComputerSystem", "Name") = Environment.MachineName)
+    End Sub
+
+    Private Function WmiGet(ByVal WmiCls As String, ByVal WmiPrp As String) As String
+        Try
+            Using mos As New ManagementObjectSearcher("SELECT " & WmiPrp & " FROM " & WmiCls)
+                For Each mo As ManagementObject In mos.Get()
+                    If Not mo(WmiPrp) Is Nothing Then Return Trim(mo(WmiPrp).ToString())
+                Next
+            End Using
+        Catch ex As Exception
+            'WMIが使えない環境では空とする
+        End Try
+        Return ""
+    End Function
+
+    '識別コード設定（コードが作れないときFalse）
+    Public Function SikiSet() As Boolean
+        Dim src As String
+        src = SK_OSSerial & SK_Pid & SK_BoadPrd & SK_DiskSerial & SK_CID1 & Environment.MachineName
+        If src = "" Then
+            DemID = ""
+            Return False
+        End If
+        Dim hs() As Byte
+        Using md As System.Security.Cryptography.MD5 = System.Security.Cryptography.MD5.Create()
+            hs = md.ComputeHash(System.Text.Encoding.UTF8.GetBytes(src))
+        End Using
+        Dim cd As String = BitConverter.ToString(hs, 0, 8).Replace("-", "")
+        DemID = cd.Substring(0, 4) & "-" & cd.Substring(4, 4) & "-" & cd.Substring(8, 4) & "-" & cd.Substring(12, 4)
+        Return True
+    End Function
+
+    'ボリューム設定（プログラムのあるドライブ）
+    Public Function VolSet() As Boolean
+        Try
+            VolSndNam = IO.Path.GetPathRoot(My.Application.Info.DirectoryPath)
+        Catch ex As Exception
+            VolSndNam = ""
+        End Try
+        Return VolSndNam <> ""
+    End Function
+
+    'ユーザーIDの入力チェック（IDになり得ないときTrue）
+    Public Function Kuzipiyo1(ByVal SikiID As String, ByVal UserID As String, ByVal RevID As String) As Boolean
+        Return Trim(UserID) = ""
+    End Function
+
+    'ユーザーIDの照合（照合方式がないため、すべて不一致とする）
+    Public Function Kuzipiyo2(ByVal SikiID As String, ByVal UserID As String, ByVal RevID As String) As Boolean
+        Return False
+    End Function
+
     Public Class CtrlArr
         ''' <summary>
         ''' Matches by reference identity. When sender is not found it returns UBound+1, for example

@@ -183,7 +183,7 @@ Public Class kz_m2
         ' This sits outside the Try, so it is checked even when loading failed.
         If Zansuu <= 0 Then
             NW = MsgBox("残り本数がありません。" & vbCrLf & "データをクリアしてください！" & vbCrLf & "ソフトを終了します。", vbInformation, "終了")
-            Me.Close()
+            BeginInvoke(New MethodInvoker(AddressOf Close))    'Load中は表示後に閉じる
         End If
 
     End Sub

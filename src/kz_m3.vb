@@ -226,7 +226,7 @@ Public Class kz_m3
 
             a = MsgBox("残り本数がありません。" & vbCrLf & "データをクリアしてください！" & vbCrLf & "ソフトを終了します。", vbInformation, "終了")
 
-            Me.Close()
+            BeginInvoke(New MethodInvoker(AddressOf Close))    'Load中は表示後に閉じる
         End If
 
 

@@ -76,19 +76,19 @@ Public Class kza_data
         Next idx
 
     End Sub
-    Private Sub TxtH1_Enter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TxtH1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles TxtH1.Enter
         TxtH1.SelectionStart = 0
         TxtH1.SelectAll()
     End Sub
 
-    Private Sub TxtH1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TxtH1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtH1.KeyDown
         If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then
             e.Handled = True
             TxtS(0).Focus()
         End If
     End Sub
 
-    Private Sub TxtH1_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub TxtH1_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TxtH1.Validating
         If TxtH1.Text < 1 Or TxtH1.Text > 16 Then
             MsgBox("範囲外の数字です！(1-16)", vbInformation)
             e.Cancel = True

@@ -8,8 +8,8 @@ Public Class kza_kan
 
             ' Image.FromFile throws when either icon file is missing, which skips all the slider
             ' and option setup below and leaves the labels showing "**".
-            PIC1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\go.ico")
-            PIC2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\stop.ico")
+            PIC1.Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "go.ico"))
+            PIC2.Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "stop.ico"))
 
             ' Each Value must lie within its slider's range (1-60, 1-10, 1-20, 1-10) or the setter
             ' throws, and the remaining steps are skipped.

@@ -73,7 +73,7 @@ L0:
     End Sub
 
     Private Sub CmdTst3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdTst3.Click
-        FlgTst5 = True
+        FlgTst4 = True
         TstGint9 = TR3.Value
         KZ_M4.ShowDialog()
     End Sub

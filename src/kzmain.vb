@@ -4,6 +4,8 @@ Imports Microsoft.VisualBasic
 Module kzmain
     Declare Function GetSystemMetrics Lib "user32" _
         (ByVal nIndex As Integer) As Integer
+    Public Const SM_CXSCREEN As Integer = 0
+    Public Const SM_CYSCREEN As Integer = 1
 
     Declare Function ShowCursor Lib "user32" _
         (ByVal bShow As Integer) As Integer
@@ -297,6 +299,7 @@ Module kzmain
     Public mlml5 As Long
 
     Sub main()
+        Application.Run(kmenu)
     End Sub
     Function PrevInstance() As Boolean
         Dim MySelf As String
@@ -857,12 +860,12 @@ L0:
         DINT5 = 3   '判別
         GmType = 6   '1
 
-        PFNM(0) = My.Application.Info.DirectoryPath & "\sample1.bmp"
-        PFNM(1) = My.Application.Info.DirectoryPath & "\sample2.bmp"
-        PFNM(2) = My.Application.Info.DirectoryPath & "\sample3.bmp"
-        PFNM(3) = My.Application.Info.DirectoryPath & "\sample4.bmp"
-        PFNM(4) = My.Application.Info.DirectoryPath & "\sample5.bmp"
-        PFNM(5) = My.Application.Info.DirectoryPath & "\sample6.bmp"
+        PFNM(0) = IO.Path.Combine(My.Application.Info.DirectoryPath, "sample1.bmp")
+        PFNM(1) = IO.Path.Combine(My.Application.Info.DirectoryPath, "sample2.bmp")
+        PFNM(2) = IO.Path.Combine(My.Application.Info.DirectoryPath, "sample3.bmp")
+        PFNM(3) = IO.Path.Combine(My.Application.Info.DirectoryPath, "sample4.bmp")
+        PFNM(4) = IO.Path.Combine(My.Application.Info.DirectoryPath, "sample5.bmp")
+        PFNM(5) = IO.Path.Combine(My.Application.Info.DirectoryPath, "sample6.bmp")
 
         PFNM(6) = ""
         PFNM(7) = ""
@@ -903,12 +906,12 @@ L0:
         RchPER3 = 40
 
 
-        PFNM2(0) = My.Application.Info.DirectoryPath & "\ww1.bmp"
-        PFNM2(1) = My.Application.Info.DirectoryPath & "\ww2.bmp"
-        PFNM2(2) = My.Application.Info.DirectoryPath & "\ww3.bmp"
-        PFNM2(3) = My.Application.Info.DirectoryPath & "\ww4.bmp"
-        PFNM2(4) = My.Application.Info.DirectoryPath & "\ww5.bmp"
-        PFNM2(5) = My.Application.Info.DirectoryPath & "\ww6.bmp"
+        PFNM2(0) = IO.Path.Combine(My.Application.Info.DirectoryPath, "ww1.bmp")
+        PFNM2(1) = IO.Path.Combine(My.Application.Info.DirectoryPath, "ww2.bmp")
+        PFNM2(2) = IO.Path.Combine(My.Application.Info.DirectoryPath, "ww3.bmp")
+        PFNM2(3) = IO.Path.Combine(My.Application.Info.DirectoryPath, "ww4.bmp")
+        PFNM2(4) = IO.Path.Combine(My.Application.Info.DirectoryPath, "ww5.bmp")
+        PFNM2(5) = IO.Path.Combine(My.Application.Info.DirectoryPath, "ww6.bmp")
 
         PFNM2(6) = ""
         PFNM2(7) = ""
