@@ -1,0 +1,77 @@
+' One draw on each draw screen, started by a left click as the screen's own handler takes it.
+Public Class DrawTests
+    Private Shared Function Click() As MouseEventArgs
+        Return New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)
+    End Function
+
+    Private Shared Sub AssertOneDrawSaved()
+        Assert.Equal(9L, Zansuu)
+        Assert.Equal(1L, KAK2(SDX))
+        DataRead()
+        Assert.Equal(9L, Zansuu)
+    End Sub
+
+    <Fact>
+    Public Sub Draw1ShowsTheWinnerText()
+        FreshGame()
+        Dim f As New KZ_M1
+        f.Show()
+        Answering(Sub() f.AllControl_MouseDown(f, Click()))
+        AssertOneDrawSaved()
+        Assert.True(f.Controls("LBB" & SDX).Visible)
+        Assert.Equal(Kcnt1(SDX), f.Controls("LBB" & SDX).Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Draw2LightsTheWinnerBox()
+        FreshGame()
+        Dim f As New kz_m2
+        f.Show()
+        Answering(Sub() f.AllControl_MouseDown(f, Click()))
+        AssertOneDrawSaved()
+        Assert.Equal(ColorTranslator.FromWin32(BF_Bcol(2)).ToArgb(), f.Controls("PIC" & SDX).BackColor.ToArgb())
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Draw3UncoversTheWinnerPicture()
+        FreshGame()
+        Dim f As New kz_m3
+        f.Show()
+        Assert.NotNull(f.PIC0.Image)
+        Answering(Sub() f.AllControl_MouseDown(f, Click()))
+        AssertOneDrawSaved()
+        Assert.False(f.Controls.Find("lb" & SDX, True)(0).Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Draw4StopsTheDrumOnTheWinner()
+        FreshGame()
+        Dim f As New KZ_M4
+        f.Show()
+        Answering(Sub() f.AllControl_MouseDown(f, Click()))
+        AssertOneDrawSaved()
+        Assert.Equal(-SDX * CInt(GAM_H), f.PIC1.Top)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Draw5StopsTheReelOnTheWinner()
+        FreshGame()
+        Dim f As New KZ_M5
+        f.Show()
+        Answering(Sub()
+                      f.AllControl_MouseDown(f, Click())
+                      Dim t = Date.Now
+                      Do While (Date.Now - t).TotalSeconds < 3
+                          Application.DoEvents()
+                      Loop
+                  End Sub)
+        AssertOneDrawSaved()
+        Assert.Equal(Kcnt1(SDX), f.LB1.Text)
+        Assert.Equal(-SDX * CInt(GAM_H), f.PIC1.Top)
+        f.Close()
+    End Sub
+End Class
