@@ -3,19 +3,20 @@
 Friend Module TestHelp
     Public Boxes As New List(Of String)
 
-    ' Runs act; every 50 ms a timer on this thread answers each open message box and closes kuzi_dlg.
-    Public Sub Answering(ByVal act As Action, Optional ByVal answer As DialogResult = DialogResult.Yes)
+    ' Runs act; every 50 ms a timer on this thread answers each open message box, closes kuzi_dlg,
+    ' and hands any other open form to closer, which may note and close it.
+    Public Sub Answering(ByVal act As Action, Optional ByVal answer As DialogResult = DialogResult.Yes, Optional ByVal closer As Action(Of Form) = Nothing)
         Boxes.Clear()
         Using tm As New Timer()
             tm.Interval = 50
-            AddHandler tm.Tick, Sub() CloseBoxes(answer)
+            AddHandler tm.Tick, Sub() CloseBoxes(answer, closer)
             tm.Start()
             act()
         End Using
         Application.DoEvents()
     End Sub
 
-    Private Sub CloseBoxes(ByVal answer As DialogResult)
+    Private Sub CloseBoxes(ByVal answer As DialogResult, ByVal closer As Action(Of Form))
         Dim open As New List(Of Form)
         For Each f As Form In Application.OpenForms
             open.Add(f)
@@ -28,6 +29,8 @@ Friend Module TestHelp
             ElseIf TypeOf f Is kuzi_dlg Then
                 Boxes.Add("kuzi_dlg")
                 f.Close()
+            ElseIf closer IsNot Nothing Then
+                closer(f)
             End If
         Next
     End Sub
