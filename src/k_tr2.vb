@@ -18,7 +18,6 @@ Public Class k_tr2
         Dim n As Integer
         Dim SimNo As Long
         Dim SimAta(15) As Long
-        Dim DRX2 As String
         '抽選データ退避用
         Dim SvK1(15) As Long, SvK2(15) As Long
         Dim SvK3(15) As Single, SvK4(15) As Single
@@ -46,12 +45,7 @@ Public Class k_tr2
                 確率ADJ()
                 SimNo = SimNo + 1
                 SimAta(SDX) = SimAta(SDX) + 1
-                DRX2 = "  "
-                If StpReach = True Then
-                    If RchUse = 0 Then DRX2 = "R2"
-                    If RchUse = 1 Then DRX2 = "R3"
-                End If
-                List1.Items.Add(A_string.Right("      " & Str(SimNo), 5) & "  " & A_string.Right("  " & Str(SDX + 1), 2) & "  " & DRX2 & "  " & Kcnt1(SDX))
+                List1.Items.Add(A_string.Right("      " & Str(SimNo), 5) & "  " & A_string.Right("  " & Str(SDX + 1), 2) & "  " & ReachMark() & "  " & Kcnt1(SDX))
             Loop
         Finally
             '抽選データを元に戻す

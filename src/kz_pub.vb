@@ -224,13 +224,7 @@ Module kz_pub
             L1.DRX1 = Right("      " & Str(r + 1), 5)
             L1.DR1 = Right("  " & Str(SDX + 1), 2)
 
-            Dim DRX2 As String = "  "
-            If StpReach = True Then
-                If RchUse = 0 Then DRX2 = "R2"
-                If RchUse = 1 Then DRX2 = "R3"
-            End If
-
-            L1.DR2 = DRX2
+            L1.DR2 = ReachMark()
             L1.DR3 = Format$(Now, "yy/MM/dd")
             L1.DR4 = Format$(Now, "HH:mm:ss")
             L1.DR5 = Kcnt1(SDX)
@@ -244,6 +238,15 @@ Module kz_pub
         End Try
 
     End Sub
+
+    'リーチ表示（リーチで終わった抽選のR2/R3）
+    Public Function ReachMark() As String
+        ReachMark = "  "
+        If StpReach = True Then
+            If RchUse = 0 Then ReachMark = "R2"
+            If RchUse = 1 Then ReachMark = "R3"
+        End If
+    End Function
 
     Public Sub LogClr()
         Dim F3 As Integer = FreeFile()
