@@ -146,10 +146,11 @@ Public Class KZ_M5
     End Sub
 
     Sub AllControl_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        ' In any test mode a click only closes the form. FcEnd makes the running test loops leave.
+        ' In any test mode a click only closes the form. FcEnd makes the running test loops leave;
+        ' those loops run in Load, which then closes the form once it is shown.
         If (FlgTst5 Or FlgTst51 Or FlgTst52 Or FlgTst53) = True Then
             FcEnd = True
-            Me.Close()
+            If FlgTst5 = True Then Me.Close()
             Exit Sub
         End If
 
@@ -205,7 +206,7 @@ Public Class KZ_M5
     Private Sub KZ_M5_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If (FlgTst5 Or FlgTst51 Or FlgTst52 Or FlgTst53) = True Then
             FcEnd = True
-            Me.Close()
+            If FlgTst5 = True Then Me.Close()    'ほかのテストはLoad中のループが閉じる
             Exit Sub
         End If
         If AtaTxt = True Then
@@ -288,7 +289,7 @@ Public Class KZ_M5
             Randomize()
             NMX = Int(Kind * Rnd())    '常に引き当てを行う
 
-            TMR_BK3.Interval = DINT9 * 10
+            TMR_BK3.Interval = DINT10 * 10
 
             Randomize()
             NMX = Int(Kind * Rnd())
@@ -355,6 +356,7 @@ Public Class KZ_M5
             DrmMovTest9()
         End If
 
+        Focus()    'テストはLoad中に回すので先にキー入力を受ける
 
         If FlgTst51 = True Then
             TstWait = TstGint5
@@ -369,6 +371,7 @@ Public Class KZ_M5
             GReach6 = TstGreach6
             DrmMovTest3()
         End If
+        If FcEnd = True Then BeginInvoke(New MethodInvoker(AddressOf Close))    'テスト終了　Load中は表示後に閉じる
         If DisPlayMode = True Then
             Dim MesNo As Long
             MesNo = MsgBox("ディスプレイモードで実行します！" & vbCrLf & "(自動実行)", MsgBoxStyle.Information, "情報")
@@ -560,9 +563,9 @@ ErrFile:
 
             NMX = TSdx
 
+            DRM_Stop()    'リーチ時はReachACTが終える
         End If
 
-        DRM_Stop()
         If FcEnd = True Then
             Exit Sub
         End If
@@ -1342,7 +1345,7 @@ GoPt3End:
 
     Private Sub TMR_BK3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TMR_BK3.Tick
 
-        ' Each tick toggles PIC1. With the interval of DINT9 * 10 ms set in Load, DINT9 5 flashes
+        ' Each tick toggles PIC1. With the interval of DINT10 * 10 ms set in Load, DINT10 5 flashes
         ' every 50 ms. In FlgTst5 the flashing never ends.
         PIC1.Visible = Not (PIC1.Visible)
 
@@ -1456,11 +1459,10 @@ Mov2:
         Me.Cursor = New Cursor(My.Application.Info.DirectoryPath & "\stop.ico")
 
 
-        ' This spins until a click or key sets FcEnd. The wait is skipped whenever TstGint5 is 0,
-        ' whichever value TstWait holds.
+        ' This spins until a click or key sets FcEnd. The wait is skipped when TstWait is 0.
         Do
             If FcEnd = True Then Exit Sub
-            If TstGint5 > 0 Then
+            If TstWait > 0 Then
                 BB = TMwaitMM(TstWait)
             End If
 

@@ -217,7 +217,7 @@ ErrHand:
             LBN4.Text = RchPER1
             LBN5.Text = RchPER2
             LBN6.Text = RchPER3
-            LB3.Text = "10/100秒"
+            LB3.Text = DINT10 & "/100秒"
             ' A stored value outside a trackbar's range makes the Value setter throw. The Catch
             ' then skips the remaining lines, including the lock setup.
             TR1.Value = GInt5    '抽選中
