@@ -503,10 +503,8 @@ err:
         Randomize()
         '同じ番号は表示しない
 Sun10:
-        ' This needs Kind of at least 2. With one label no different number can be drawn, and this
-        ' never exits.
         NMX2 = Int(Rnd() * Kind)     'ラベル番号ランダム発生
-        If NMX2 = NMX Then
+        If NMX2 = NMX And Kind > 1 Then
             Application.DoEvents()
             GoTo Sun10
         End If

@@ -5,6 +5,7 @@ Module kuziuty
         ' Playback errors are only shown in a message box.
         On Error GoTo SndTER
         If CntiStp Then Exit Sub
+        If NM > UBound(SNDX) Then Exit Sub    '停止音なし(99)は鳴らさない
         If SndUse Then My.Computer.Audio.Play(SNDX(NM), AudioPlayMode.Background)
         Exit Sub
 SndTER:

@@ -89,13 +89,12 @@ Public Class kza_data
     End Sub
 
     Private Sub TxtH1_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TxtH1.Validating
-        If TxtH1.Text < 1 Or TxtH1.Text > 16 Then
+        If Val(TxtH1.Text) < 1 Or Val(TxtH1.Text) > 16 Then
             MsgBox("範囲外の数字です！(1-16)", vbInformation)
             e.Cancel = True
 
         Else
-            Kind = CInt(TxtH1.Text)
-            TxtH1.Text = Format(Kind, "#;;")
+            TxtH1.Text = Format(CInt(Val(TxtH1.Text)), "#;;")    'Kindは登録時に変える
         End If
     End Sub
 
