@@ -98,23 +98,22 @@ Public Class kkk_gamset1
         LB12.Text = "ファイルサイズ : " & "-"
         LB13.Text = "横 : -"
         LB14.Text = "縦 : -"
-        LB15.Text = "縦 : -"
+        LB15.Text = "横 : -"
         LB16.Text = "縦 : -"
         LB10.Text = "NO-" & (Gindex + 1)
         If Gexists(Gindex) Then
             LB11.Text = "ファイル名" & " : " & (PFNM(Gindex))
             LB12.Text = "ファイルサイズ : " & Format(FileLen(PFNM(Gindex)), "#,###") & " Byte"
             PIC99.Image = System.Drawing.Image.FromFile(PFNM(Gindex))
-            LB13.Text = "横 : " & PIC99.Width & " dot"
-            LB14.Text = "縦 : " & PIC99.Height & " dot"
+            LB13.Text = "横 : " & PIC99.Image.Width & " dot"
+            LB14.Text = "縦 : " & PIC99.Image.Height & " dot"
 
             Dim WW As Long, WH As Long, SW As Long, SH As Long, HR As Single
-            ' PIC99 is hidden and AutoSize, so after the image is assigned its Width and Height
-            ' equal the image's pixel size.
-            WW = PIC99.Width
-            WH = PIC99.Height
+            ' The size is the image's own pixel size.
+            WW = PIC99.Image.Width
+            WH = PIC99.Image.Height
             ' For example, a 1280-wide image on a 1024-wide screen shows 1.250.
-            LB15.Text = "縦 : " & Format((WW / GAM_W), "0.000") & " 倍"
+            LB15.Text = "横 : " & Format((WW / GAM_W), "0.000") & " 倍"
             LB16.Text = "縦 : " & Format((WH / GAM_H), "0.000") & " 倍"
 
         End If
@@ -169,6 +168,10 @@ endp:
             PFNM(I) = ""
             PicBk(I).Image = Nothing : Gexists(I) = False
         Next
+    End Sub
+
+    Private Sub kkk_gamset1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Me.Dispose()
     End Sub
 
     Private Sub kkk_gamset1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -71,12 +71,12 @@ Public Class kkk_gamset2
         LB11.Text = "ファイル名 : " & PFNM2(Gindex)
         LB12.Text = "ファイルサイズ : " & Format(FileLen(PFNM2(Gindex)), "#,###") & " Byte"
         PIC99.Image = Image.FromFile(PFNM2(Gindex))
-        ' PIC99 is hidden and AutoSize, so its size equals the image's pixel size.
-        LB13.Text = "横 : " & PIC99.Width & " dot"
-        LB14.Text = "縦 : " & PIC99.Height & " dot"
+        ' The size is the image's own pixel size.
+        LB13.Text = "横 : " & PIC99.Image.Width & " dot"
+        LB14.Text = "縦 : " & PIC99.Image.Height & " dot"
         Dim W, H As Int64
-        W = PIC99.Width
-        H = PIC99.Height
+        W = PIC99.Image.Width
+        H = PIC99.Image.Height
         ' Scale is image size over screen size. For example, 960 / 1920 = 0.500.
         LB15.Text = "横 : " & Format(W / GAM_W, "0.000") & " 倍"
         LB16.Text = "縦 : " & Format(H / GAM_H, "0.000") & " 倍"
@@ -230,6 +230,10 @@ JP_ERR:
             Me.Close()
         End Try
     End Sub
+    Private Sub kkk_gamset2_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        Me.Dispose()
+    End Sub
+
     Private Sub kkk_gamset2_Load(sender As Object, e As EventArgs) Handles Me.Load
         Me.DoubleBuffered = True                       ' ダブルバッファリング
         If OpSyu = 4 Then
@@ -279,7 +283,7 @@ JP_ERR:
             KanriSet()
             ii = MsgBox("ドラムデータを画面解像度に合わせました。", MsgBoxStyle.Information, "設定")
         End If
-        Me.Close()
+        BeginInvoke(New MethodInvoker(AddressOf Close))    '表示完了後に閉じる
         Exit Sub
 
     End Sub
