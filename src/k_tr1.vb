@@ -58,8 +58,8 @@ Public Class k_tr1
             End If
             FileClose(FNo)
             FileOpen(FNo, FileName, OpenMode.Output)
-            ' Rows come from SDATA as filled by LogFileRead, not from the text shown in List1.
-            For idx = 1 To Honsuu
+            ' Rows come from SDATA as filled by LogFileRead, one per record kept (DataMax).
+            For idx = 1 To DataMax
                 WriteLine(FNo, SDATA(idx, 1), SDATA(idx, 2), SDATA(idx, 3), SDATA(idx, 4), SDATA(idx, 5), SDATA(idx, 6))
             Next
             FileClose(FNo)
@@ -78,6 +78,7 @@ Public Class k_tr1
         Dim rc As Long
         Try
             List1.Items.Clear()
+            DataMax = 0
             FileClose(fno)
             ' Random mode with the record length lets FileGet fetch record i directly, counting
             ' from 1.
@@ -102,6 +103,7 @@ Public Class k_tr1
                     SDATA(i, 4) = DR3
                     SDATA(i, 5) = DR4
                     SDATA(i, 6) = DR5
+                    DataMax = i
                 End If
                 wdat = DRX1 & "  " & DR1 & "  " & DR2 & "  " & DR3 & " " & DR4 & "  " & DR5
                 List1.Items.Add(wdat)

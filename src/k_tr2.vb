@@ -22,7 +22,7 @@ Public Class k_tr2
         Dim SvK1(15) As Long, SvK2(15) As Long
         Dim SvK3(15) As Single, SvK4(15) As Single
         Dim SvHon As Long, SvZan As Long
-        Dim SvHen1 As Integer, SvHen2 As Integer
+        Dim SvHen1 As Integer, SvHen2 As Integer, SvRch As Integer
 
         rc = MsgBox("シミュレーションを実行しますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "確認")
         If rc <> vbYes Then Exit Sub
@@ -35,7 +35,7 @@ Public Class k_tr2
         For n = 0 To 15
             SvK1(n) = KAK1(n) : SvK2(n) = KAK2(n) : SvK3(n) = KAK3(n) : SvK4(n) = KAK4(n)
         Next n
-        SvHon = Honsuu : SvZan = Zansuu : SvHen1 = Kakhen1 : SvHen2 = Kakhen2
+        SvHon = Honsuu : SvZan = Zansuu : SvHen1 = Kakhen1 : SvHen2 = Kakhen2 : SvRch = RchUse
 
         List1.Items.Clear()
         List2.Items.Clear()
@@ -52,12 +52,13 @@ Public Class k_tr2
             For n = 0 To 15
                 KAK1(n) = SvK1(n) : KAK2(n) = SvK2(n) : KAK3(n) = SvK3(n) : KAK4(n) = SvK4(n)
             Next n
-            Honsuu = SvHon : Zansuu = SvZan : Kakhen1 = SvHen1 : Kakhen2 = SvHen2
+            Honsuu = SvHon : Zansuu = SvZan : Kakhen1 = SvHen1 : Kakhen2 = SvHen2 : RchUse = SvRch
             DataSet()
         End Try
 
+        '種類ごとに抽選数 / 残り本数
         For n = 0 To Kind - 1
-            List2.Items.Add(A_string.Right("  " & Str(n + 1), 2) & "  " & Kcnt1(n) & " : " & SimAta(n) & " / " & KAK1(n))
+            List2.Items.Add(A_string.Right("  " & Str(n + 1), 2) & "  " & Kcnt1(n) & " : " & SimAta(n) & " / " & (KAK1(n) - KAK2(n)))
         Next n
     End Sub
 End Class

@@ -31,6 +31,7 @@ Public Class kz_rnd1
         Dim NewHon(15) As Long
         Dim NewKak(15) As Single
         Dim Txt As String
+        Dim KakGokei As Decimal
 
         yn = MsgBox("設定を登録しますか？", vbYesNo + vbInformation, "確認")
         If yn <> vbYes Then Exit Sub
@@ -50,8 +51,13 @@ Public Class kz_rnd1
                     Exit Sub
                 End If
                 NewKak(idx) = CSng(Txt)
+                If idx < Kind - 1 Then KakGokei = KakGokei + CDec(Txt)    '最後の種類は残りの確率
             End If
         Next idx
+        If KakGokei > 1 Then
+            yn = MsgBox("確率の合計が１を超えています！", vbExclamation, "入力エラー")
+            Exit Sub
+        End If
         If Gokei <= 0 Then
             yn = MsgBox("本数の合計が０です！", vbExclamation, "入力エラー")
             Exit Sub

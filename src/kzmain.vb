@@ -1012,8 +1012,8 @@ L0:
         Next n
 
 
-        Honsuu = 79   '13
-        Zansuu = 79   '6
+        Honsuu = 30   '13
+        Zansuu = 30   '6
         Kakhen1 = 0   '1
         Kakhen2 = 0   '1
 
