@@ -262,6 +262,7 @@ LOOP1:                              '開始直後に止める対策
         Lbbs(NMX).ForeColor = ColorTranslator.FromWin32(CInt(Col_Win2))
         Dim SBX As Boolean
         SBX = TMwaitMM(1000 * FrzTime)     ' 待機
+        If IsDisposed Then Exit Sub   '待機中に閉じていたら終了
 
         DRMACT = False
         KeySX = False

@@ -301,9 +301,16 @@ Module kzmain
     Sub main()
         Application.Run(kmenu)
     End Sub
+    Dim PrevLock As IO.FileStream    '起動中はロックを保持（Monoではプロセス名で見つからない）
     Function PrevInstance() As Boolean
         Dim MySelf As String
 
+        Try
+            PrevLock = New IO.FileStream(My.Application.Info.DirectoryPath & "\KZL2.LCK", IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite, IO.FileShare.ReadWrite)
+            PrevLock.Lock(0, 1)
+        Catch ex As IO.IOException
+            Return True
+        End Try
         MySelf = Process.GetCurrentProcess.ProcessName
 
         ' 二重起動している場合はTrueを返す
