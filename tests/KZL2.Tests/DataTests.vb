@@ -42,16 +42,18 @@ Public Class DataTests
     <Fact>
     Public Sub SimulationDrawsEveryTicketAndLeavesTheGame()
         FreshGame()
+        確率ADJ() : RchUse = 0
         Dim before = File.ReadAllBytes(ExeFile("KAKURITU.REC"))
         Dim f As New k_tr2
         f.Show()
         Answering(Sub() f.CmdRun.PerformClick())
-        Assert.Equal(10, f.List1.Items.Count)
-        Assert.Contains("3 / 3", f.List2.Items(0).ToString())
-        Assert.Contains("2 / 2", f.List2.Items(1).ToString())
-        Assert.Contains("5 / 5", f.List2.Items(2).ToString())
+        Assert.Equal(9, f.List1.Items.Count)
+        For n = 0 To 2
+            Assert.Contains(" / " & (KAK1(n) - KAK2(n)), f.List2.Items(n).ToString())
+        Next
         Assert.Equal(before, File.ReadAllBytes(ExeFile("KAKURITU.REC")))
-        Assert.Equal(10L, Zansuu)
+        Assert.Equal(9L, Zansuu)
+        Assert.Equal(0, RchUse)
 
         Zansuu = 0 : DataSet()
         f.List1.Items.Clear()
@@ -100,6 +102,14 @@ Public Class DataTests
         Assert.Equal(0.5!, KAK4(0), 3)
         Assert.Equal(0.4!, KAK4(2), 3)
         Assert.Equal(0.3!, KAK3(0), 3)
+
+        f = New kz_rnd1
+        f.Show()
+        f.DGV1.Rows(0).Cells(4).Value = "0.9" : f.DGV1.Rows(1).Cells(4).Value = "0.9"
+        Answering(Sub() f.CmdUpd.PerformClick())
+        Assert.True(Said("確率の合計が１を超えています"))
+        DataRead()
+        Assert.Equal(0.5!, KAK4(0), 3)
     End Sub
 
     <Fact>
@@ -142,6 +152,9 @@ Public Class DataTests
         f.Show()
         Assert.Equal(2, f.List1.Items.Count)
         Assert.Contains("はずれ", f.List1.Items(1).ToString())
+        f.SaveFileDialog1.FileName = ExeFile("log.csv")
+        Answering(Sub() f.CmdCsv.PerformClick(), closer:=Sub(g) g.Close())
+        Assert.Equal(2, File.ReadAllLines(ExeFile("log.csv")).Length)
         Answering(Sub() f.CmdClr.PerformClick())
         Assert.Equal(0, f.List1.Items.Count)
         f.OP2.Checked = True

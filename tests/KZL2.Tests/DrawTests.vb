@@ -58,10 +58,25 @@ Public Class DrawTests
     End Sub
 
     <Fact>
+    Public Sub Draw1WithOneTierAndNoStopSound()
+        FreshGame()
+        Kind = 1 : KAK1(0) = 10 : Kcnt2(0) = 99 : SndUse = True
+        CL_KEISAN_SOK() : DataSet() : KanriSet()
+        Dim f As New KZ_M1
+        f.Show()
+        Answering(Sub() f.AllControl_MouseDown(f, Click()))
+        AssertOneDrawSaved()
+        Assert.True(f.Controls("LBB0").Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Draw5StopsTheReelOnTheWinner()
         FreshGame()
+        DINT9 = 30 : DINT10 = 23 : KanriSet()
         Dim f As New KZ_M5
         f.Show()
+        Assert.Equal(230, f.TMR_BK3.Interval)
         Answering(Sub()
                       f.AllControl_MouseDown(f, Click())
                       Dim t = Date.Now
@@ -72,6 +87,30 @@ Public Class DrawTests
         AssertOneDrawSaved()
         Assert.Equal(Kcnt1(SDX), f.LB1.Text)
         Assert.Equal(-SDX * CInt(GAM_H), f.PIC1.Top)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Draw5ReachWithFlashEndsTheDrawOnce()
+        FreshGame()
+        FrhTime = 3 : RchUse = 0
+        For i = 0 To 2
+            Kcnt3(i) = True : Kcnt4(i) = True
+        Next
+        KanriSet()
+        Dim f As New KZ_M5
+        f.Show()
+        Answering(Sub() f.AllControl_MouseDown(f, Click()))
+        Assert.True(f.TMR_BK3.Enabled)
+        Assert.Same(Cursors.No, f.Cursor)
+        Answering(Sub()
+                      Dim t = Date.Now
+                      Do While f.Cursor Is Cursors.No AndAlso (Date.Now - t).TotalSeconds < 8
+                          Application.DoEvents()
+                      Loop
+                  End Sub)
+        Assert.False(f.TMR_BK3.Enabled)
+        AssertOneDrawSaved()
         f.Close()
     End Sub
 End Class

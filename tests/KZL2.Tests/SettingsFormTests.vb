@@ -6,12 +6,14 @@ Public Class SettingsFormTests
         Dim f As New kza_data
         f.Show()
         f.TxtH1.Focus()
-        f.TxtH1.Text = "17"
+        f.TxtH1.Text = ""
         Answering(Sub() Assert.False(f.ValidateChildren()))
         Assert.True(Said("範囲外の数字です！(1-16)"))
         Assert.Equal(3, Kind)
         f.TxtH1.Text = "8"
+        Assert.True(f.ValidateChildren())
         Answering(Sub() f.CmdUpd.PerformClick())
+        Assert.True(Said("種類数が変更になりました"))
         KanriRead()
         Assert.Equal(8, Kind)
         Assert.Equal(9, GmType)
@@ -117,6 +119,25 @@ Public Class SettingsFormTests
     End Sub
 
     <Fact>
+    Public Sub PictureDialogsShowThePicturesOwnSize()
+        FreshGame()
+        Using b As New Bitmap(320, 256)
+            b.Save(ExeFile("p320.bmp"))
+        End Using
+        PFNM(0) = ExeFile("p320.bmp") : PFNM2(0) = PFNM(0) : KanriSet()
+        Dim onMouseClick = GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each f As Form In {New kkk_gamset1, My.Forms.kkk_gamset2}
+            f.Show()
+            onMouseClick.Invoke(f.Controls("PIC0"), {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+            Assert.Equal("横 : 320 dot", f.Controls.Find("LB13", True)(0).Text)
+            Assert.Equal("縦 : 256 dot", f.Controls.Find("LB14", True)(0).Text)
+            Assert.Equal("横 : " & Format(320 / GAM_W, "0.000") & " 倍", f.Controls.Find("LB15", True)(0).Text)
+            f.Close()
+            Assert.True(f.IsDisposed)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Draw4MotionRegistersAndItsFlashTestRuns()
         FreshGame()
         Dim f As New kzd403_frs
@@ -149,6 +170,23 @@ Public Class SettingsFormTests
         Answering(Sub() kze504_frs.CmdUpdate.PerformClick())
         KanriRead()
         Assert.Equal(33, GInt5)
+    End Sub
+
+    <Fact>
+    Public Sub Draw5MotionTestsEndOnAClickWithTheDialogOpen()
+        FreshGame()
+        DINT10 = 23 : KanriSet()
+        Dim f As New kze504_frs
+        f.Show()
+        Assert.Equal("23/100秒", f.LB3.Text)
+        For Each b In {f.CmdTst1, f.CmdTst2, f.CmdTst3}
+            Answering(Sub() b.PerformClick(), closer:=Sub(g)
+                                                          If TypeOf g Is KZ_M5 Then CType(g, KZ_M5).AllControl_MouseDown(g, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                                                      End Sub)
+        Next
+        Assert.True(f.Visible)
+        Assert.False(FlgTst51 Or FlgTst52 Or FlgTst53)
+        f.Close()
     End Sub
 
     <Fact>

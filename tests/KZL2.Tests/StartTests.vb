@@ -5,5 +5,8 @@ Public Class StartTests
         Assert.True(File.Exists(ExeFile("drmwork.bmp")))
         Assert.True(File.Exists(ExeFile("KANKYOU.REC")))
         Assert.True(GInt5 >= 0 AndAlso GReach6 > 0)
+        Answering(Sub() DataInit())
+        Assert.Equal(KAK1(0) + KAK1(1) + KAK1(2) + KAK1(3) + KAK1(4) + KAK1(5), Honsuu)
+        Assert.Equal(Honsuu, Zansuu)
     End Sub
 End Class
