@@ -9,4 +9,21 @@ Public Class StartTests
         Assert.Equal(KAK1(0) + KAK1(1) + KAK1(2) + KAK1(3) + KAK1(4) + KAK1(5), Honsuu)
         Assert.Equal(Honsuu, Zansuu)
     End Sub
+
+    <Fact>
+    Public Sub SecondCopyIsRefusedWhileTheFirstRuns()
+        FreshGame()
+        Dim first = Process.Start("mono", ExeFile("KZL2.exe"))
+        Try
+            Dim t = Date.Now
+            Do Until File.ReadAllText("/proc/locks").Contains(" " & first.Id & " ") OrElse (Date.Now - t).TotalSeconds > 30
+                Threading.Thread.Sleep(200)
+            Loop
+            Assert.True(PrevInstance())
+        Finally
+            first.Kill()
+            first.WaitForExit()
+        End Try
+        Assert.False(PrevInstance())
+    End Sub
 End Class
