@@ -51,8 +51,12 @@ Public Class KZ_M1
 
     Private Sub KZ_M1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         SndSTP()
-        Dispose()
     End Sub
+
+    Public Shadows Function ShowDialog() As DialogResult
+        ShowDialog = MyBase.ShowDialog()
+        Dispose()       '抽選中に閉じても、ShowDialogが戻ってから破棄する
+    End Function
 
     Private Sub SetAll_Click(ByVal ctrl As Control)
         ' The labels are sized to cover the whole form, so clicks land on them. That is why the
@@ -262,7 +266,7 @@ LOOP1:                              '開始直後に止める対策
         Lbbs(NMX).ForeColor = ColorTranslator.FromWin32(CInt(Col_Win2))
         Dim SBX As Boolean
         SBX = TMwaitMM(1000 * FrzTime)     ' 待機
-        If IsDisposed Then Exit Sub   '待機中に閉じていたら終了
+        If Not Visible Then Exit Sub   '待機中に閉じていたら終了
 
         DRMACT = False
         KeySX = False

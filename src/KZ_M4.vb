@@ -186,8 +186,12 @@ SLT_NM_START:
         FlgTst41 = False
         FlgTst42 = False
         FlgTst4 = False
-        Me.Dispose()
     End Sub
+
+    Public Shadows Function ShowDialog() As DialogResult
+        ShowDialog = MyBase.ShowDialog()
+        Dispose()       '抽選中に閉じても、ShowDialogが戻ってから破棄する
+    End Function
 
     Private Sub KZ_M4_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Dim i As Integer

@@ -200,8 +200,12 @@ Public Class KZ_M5
         FlgTst51 = False
         FlgTst52 = False
         FlgTst53 = False
-        Me.Dispose()
     End Sub
+
+    Public Shadows Function ShowDialog() As DialogResult
+        ShowDialog = MyBase.ShowDialog()
+        Dispose()       '抽選中に閉じても、ShowDialogが戻ってから破棄する
+    End Function
 
     Private Sub KZ_M5_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If (FlgTst5 Or FlgTst51 Or FlgTst52 Or FlgTst53) = True Then

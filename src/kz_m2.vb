@@ -28,8 +28,11 @@ Public Class kz_m2
     End Sub
     Private Sub kmain_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         SndSTP()
-        Me.Dispose()
     End Sub
+    Public Shadows Function ShowDialog() As DialogResult
+        ShowDialog = MyBase.ShowDialog()
+        Dispose()       '抽選中に閉じても、ShowDialogが戻ってから破棄する
+    End Function
     Private Sub main2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
         If e.KeyCode = Keys.Escape Then

@@ -53,10 +53,14 @@ Public Class kz_m3
     End Sub
 
     Private Sub kz_m3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' The sound is stopped before Dispose so no sound outlives the form.
+        ' The sound is stopped here so no sound outlives the form.
         Call KuziUty.SNDSTP()
-        Me.Dispose()
     End Sub
+
+    Public Shadows Function ShowDialog() As DialogResult
+        ShowDialog = MyBase.ShowDialog()
+        Dispose()       '抽選中に閉じても、ShowDialogが戻ってから破棄する
+    End Function
 
     Private Sub kz_m3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim a As Long

@@ -113,4 +113,45 @@ Public Class DrawTests
         AssertOneDrawSaved()
         f.Close()
     End Sub
+
+    ' Shows a draw screen as the menu does and presses Escape when pressNow says so (a 強制終了 box is
+    ' answered Yes). A ShowDialog still waiting after 20 s is ended by an exception.
+    Private Shared Sub ShowAndEscape(ByVal f As Object, ByVal pressNow As Func(Of Boolean))
+        Dim onKeyDown = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim started = Date.Now
+        Dim pressed = False
+        Using esc As New Timer With {.Interval = 50}
+            AddHandler esc.Tick, Sub()
+                                     If (Date.Now - started).TotalSeconds > 20 Then
+                                         esc.Stop() : Throw New TimeoutException("ShowDialog が戻らない")
+                                     ElseIf Not pressed AndAlso f.Visible AndAlso pressNow() Then
+                                         pressed = True : onKeyDown.Invoke(f, {New KeyEventArgs(Keys.Escape)})
+                                     End If
+                                 End Sub
+            esc.Start()
+            Answering(Sub() f.ShowDialog())
+        End Using
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub EscapeDuringADrawClosesEachDrawScreen()
+        For Each f As Object In {New KZ_M1, New kz_m2, New kz_m3, New KZ_M4, New KZ_M5}
+            FreshGame()
+            AddHandler CType(f, Form).Shown, Sub() f.BeginInvoke(New MethodInvoker(Sub() f.AllControl_MouseDown(f, Click())))
+            ShowAndEscape(f, Function() Zansuu = 9)
+            Assert.True(Said("強制終了しますか？"))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Draw1DisplayModeEscapeInThePauseStopsTheDraws()
+        FreshGame()
+        DisPlayMode = True : FrzTime = 3 : KanriSet()
+        Dim f As New KZ_M1
+        Dim drawing = GetType(KZ_M1).GetField("DRMACT", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        ShowAndEscape(f, Function() Zansuu = 9 AndAlso Not drawing.GetValue(f))
+        Assert.False(Said("強制終了しますか？"))
+        Assert.Equal(9L, Zansuu)
+    End Sub
 End Class
