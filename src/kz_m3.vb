@@ -804,7 +804,7 @@ L300:
         Application.DoEvents()
 
         ' A key or mouse handler run from DoEvents may have closed the form; leave here so no
-        ' later step touches disposed controls.
+        ' later step runs on the closed form.
         If FcEnd = True Then
             Me.Close()
             Exit Sub
