@@ -168,6 +168,7 @@ Sun01:
         If LogUse Then LogWrite()
 
         KeySX = False
+        USETIME = 0     '前回のTab・右クリック分を戻す
 
         MAINROLL()        '④メインサブルーチン
 
@@ -370,6 +371,7 @@ err:
                     Exit Sub
                 End If
             Else
+                FcEnd = True        '当選表示・フラッシュ中のループも終える
                 Me.Close()
                 Exit Sub
             End If

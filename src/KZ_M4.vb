@@ -68,6 +68,7 @@ Public Class KZ_M4
         Call 確率ADJ()
         If LogUse = True Then Call LogWrite()
         KeySX = False
+        USETIME = 0     '前回のTab・右クリック分を戻す
         Call MAINROLL()
         If FcEnd = True Then Exit Sub
     End Sub
@@ -212,6 +213,7 @@ SLT_NM_START:
                     Exit Sub
                 End If
             Else
+                FcEnd = True        '当選表示・フラッシュ中のループも終える
                 Me.Close()
                 Exit Sub
             End If

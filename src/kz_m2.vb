@@ -48,6 +48,7 @@ Public Class kz_m2
                 Else
                 End If
             Else
+                FcEnd = True        '当選表示・フラッシュ中のループも終える
                 Me.Close() : Exit Sub
             End If
         End If
@@ -627,8 +628,10 @@ Public Class kz_m2
             LogWrite()
         End If
 
-        ' KeySX is cleared so a stop press left from the last run cannot end this one at once.
+        ' KeySX and USETIME are cleared so a stop press, Tab or right click left from the last run
+        ' cannot end this one at once.
         KeySX = False
+        USETIME = 0
         MAINROLL()
         If FcEnd = True Then Exit Sub
 

@@ -74,6 +74,7 @@ Public Class kz_m3
                 a = MsgBox("強制終了しますか？", vbCritical Or vbQuestion Or vbYesNo, "確認")
                 If a = vbYes Then FcEnd = True : Me.Close() : Exit Sub
             Else
+                FcEnd = True        '当選表示・フラッシュ中のループも終える
                 Me.Close()
                 Exit Sub
             End If
@@ -726,6 +727,7 @@ L0100:    '10400
         End If
 
         KeySX = False
+        USETIME = 0     '前回のTab・右クリック分を戻す
 
         Call MAINROLL()       '転送動作メインルーチンへ
 

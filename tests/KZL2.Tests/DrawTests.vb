@@ -145,6 +145,49 @@ Public Class DrawTests
     End Sub
 
     <Fact>
+    Public Sub EscapeInTheFlashClosesEachDrawScreenAtOnce()
+        For Each f As Object In {New KZ_M1, New kz_m2, New kz_m3, New KZ_M4}
+            FreshGame()
+            FrhTime = 10
+            For i = 0 To 2
+                Kcnt3(i) = True : Kcnt4(i) = False
+            Next
+            KanriSet()
+            AddHandler CType(f, Form).Shown, Sub() f.BeginInvoke(New MethodInvoker(Sub() f.AllControl_MouseDown(f, Click())))
+            Dim flash = CType(f.GetType().GetProperty("TMR_BK3", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), Timer)
+            Dim t = Date.Now
+            ShowAndEscape(f, Function() flash.Enabled)
+            Assert.True((Date.Now - t).TotalSeconds < 7, f.Name)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RightClickInOneDrawLeavesTheNextDrawItsSpin()
+        For Each f As Object In {New KZ_M1, New kz_m2, New kz_m3, New KZ_M4}
+            FreshGame()
+            StpTime = 4 : FrzTime = 0
+            For i = 0 To 2
+                Kcnt3(i) = False : Kcnt4(i) = False
+            Next
+            KanriSet()
+            f.Show()
+            Using rc As New Timer With {.Interval = 300}
+                AddHandler rc.Tick, Sub()
+                                        rc.Stop()
+                                        f.AllControl_MouseDown(f, New MouseEventArgs(MouseButtons.Right, 1, 10, 10, 0))
+                                    End Sub
+                rc.Start()
+                Answering(Sub() f.AllControl_MouseDown(f, Click()))
+            End Using
+            Dim t = Date.Now
+            Answering(Sub() f.AllControl_MouseDown(f, Click()))
+            Assert.True((Date.Now - t).TotalSeconds >= 4, f.Name)
+            Assert.Equal(8L, Zansuu)
+            f.Close()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Draw1DisplayModeEscapeInThePauseStopsTheDraws()
         FreshGame()
         DisPlayMode = True : FrzTime = 3 : KanriSet()
