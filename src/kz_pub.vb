@@ -80,14 +80,14 @@ Module kz_pub
                     End If
                 Next i2
 
-                'リトライ処理
+                'リトライ処理（リーチなしで、フリーズの判定へ）
                 If Kakt1 = 0 Then
                     RchUse = 2
-                    Exit Sub
+                    GoTo 再抽選P
                 End If
                 If i >= 50 Then
                     RchUse = 2
-                    Exit Sub
+                    GoTo 再抽選P
                 End If
             Next i
         End If
@@ -112,14 +112,14 @@ Module kz_pub
                     End If
                 Next i3
 
-                'リトライ処理
+                'リトライ処理（リーチなしで、フリーズの判定へ）
                 If Kakt1 = 0 Then
                     RchUse = 2
-                    Exit Sub
+                    GoTo 再抽選R3
                 End If
                 If i >= 50 Then
                     RchUse = 2
-                    Exit Sub
+                    GoTo 再抽選R3
                 End If
             Next i
         End If
@@ -255,7 +255,7 @@ Module kz_pub
             FileOpen(F3, LogFlName, OpenMode.Output)
             FileClose(F3)
 
-            IO.File.Delete(F3)
+            IO.File.Delete(LogFlName)
 
         Catch ex As Exception
             FileClose(F3)

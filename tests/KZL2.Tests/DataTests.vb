@@ -40,6 +40,16 @@ Public Class DataTests
     End Sub
 
     <Fact>
+    Public Sub AMissedSecondDrawStillLeavesTheFlashToTheMainDraw()
+        FreshGame()
+        Kind = 1 : KAK1(0) = 10 : Kcnt3(0) = True : SetRchUse = 0 : RchUse = 0
+        CL_KEISAN_SOK()
+        確率ADJ()
+        Assert.Equal(2, RchUse)
+        Assert.True(StpFrsh)
+    End Sub
+
+    <Fact>
     Public Sub SimulationDrawsEveryTicketAndLeavesTheGame()
         FreshGame()
         確率ADJ() : RchUse = 0
@@ -126,7 +136,7 @@ Public Class DataTests
         DataRead()
         Assert.Equal(10L, Zansuu)
         Assert.Equal(0L, KAK2(SDX))
-        Assert.Equal(0L, New FileInfo(LogFlName.Replace("\", "/")).Length)
+        Assert.False(File.Exists(LogFlName.Replace("\", "/")))
     End Sub
 
     <Fact>
