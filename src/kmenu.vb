@@ -20,6 +20,7 @@ Public Class kmenu
         Dim x As Boolean
 
         Dim ErrGet As String = "WIN参照"
+        On Error GoTo StartError
 
         'windows情報取得
         Get_WMI()

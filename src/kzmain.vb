@@ -646,11 +646,15 @@ L0:
 L0:
         ER = MsgBox("データが不正です！(KANRISET" & vbCrLf & Err.Description, vbCritical, "エラー")
         FileClose(GIX1)
+        Static Syokika As Boolean       '初期化中の書き込みエラーでは初期化を繰り返さない
+        If Syokika Then Exit Sub
         ER = MsgBox("環境設定データを初期設定に戻します。", vbExclamation, "くじらだライト")
         ' Reaching here resets both settings files to defaults and opens the setup dialogs, just
-        ' as a failed read does.
+        ' as a failed read does. KanriInit writes again; if that write fails too, it stops there.
+        Syokika = True
         KanriInit()
         DataInit()
+        Syokika = False
 
     End Sub
 
@@ -721,8 +725,8 @@ L0:
         FileClose(GIX1)
         FileOpen(GIX1, ff, OpenMode.Input)
 
-        ' The order must match DataSet. On error the arrays keep whatever was read so far and
-        ' nothing is reset to defaults.
+        ' The order must match DataSet. On error the draw data is reset to defaults, as KanriRead
+        ' does for the settings.
         For n = 0 To 15
             Input(GIX1, KAK1(n))
             Input(GIX1, KAK2(n))
@@ -739,6 +743,7 @@ L0:
 L0:
         ER = MsgBox("データが不正です！(DATAWRITE)" & vbCrLf & Err.Description, vbCritical, "エラー")
         FileClose(GIX1)
+        DataInit()
 
 
     End Sub

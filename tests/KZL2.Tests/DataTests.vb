@@ -16,6 +16,26 @@ Public Class DataTests
     End Sub
 
     <Fact>
+    Public Sub AnUnwritableSettingsFileIsResetOnlyOnce()
+        FreshGame()
+        Process.Start("chattr", "+i " & ExeFile("KANKYOU.REC")).WaitForExit()     '書き込めない設定ファイル
+        Try
+            Using guard As New Timer With {.Interval = 50}
+                AddHandler guard.Tick, Sub()
+                                           If Boxes.FindAll(Function(b) b.Contains("KANRISET")).Count > 5 Then
+                                               guard.Stop() : Throw New InvalidOperationException("KanriSet が繰り返す")
+                                           End If
+                                       End Sub
+                guard.Start()
+                Answering(Sub() KanriSet())
+            End Using
+            Assert.True(Said("KANRISET"))
+        Finally
+            Process.Start("chattr", "-i " & ExeFile("KANKYOU.REC")).WaitForExit()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DrawDataRoundTripThroughKakurituRec()
         FreshGame()
         KAK2(1) = 1 : KAK4(2) = 0.25! : Zansuu = 9 : Kakhen1 = 1
