@@ -120,6 +120,7 @@ Public Class kkk_gamset2
             Exit Sub
         Else
             DRM_PICT_SAVE()
+            If PUT_CANCEL = True Then PUT_CANCEL = False : Exit Sub     '保存できなければ登録しない
             GamUpd5 = True
             KanriSet()
             ii = MsgBox("登録しました！", MsgBoxStyle.Information, "背景画像")
@@ -139,6 +140,7 @@ JP_ERR:
         Catch ex As System.Exception
             Dim ii As Int64
             ii = MsgBox("ドラム画像データが保存できません！", vbExclamation, "エラー")
+            PUT_CANCEL = True
         End Try
     End Sub
 
@@ -280,8 +282,10 @@ JP_ERR:
             PUT_CANCEL = False
         Else
             DRM_PICT_SAVE()
-            KanriSet()
-            ii = MsgBox("ドラムデータを画面解像度に合わせました。", MsgBoxStyle.Information, "設定")
+            If PUT_CANCEL = False Then      '保存できなかったときは登録しない
+                KanriSet()
+                ii = MsgBox("ドラムデータを画面解像度に合わせました。", MsgBoxStyle.Information, "設定")
+            End If
         End If
         BeginInvoke(New MethodInvoker(AddressOf Close))    '表示完了後に閉じる
         Exit Sub

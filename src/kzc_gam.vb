@@ -228,6 +228,7 @@ ErrH:
     End Sub
 
     Private Sub kzc_gam_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Call KanriRead()    'ファイル読み込み（保存された色を表示する）
 
         '基本設定表示
         PIC1.BackColor = ColorTranslator.FromWin32(BF_Bcol(0))
@@ -246,7 +247,6 @@ ErrH:
 
         ' FONT_RD must follow KanriRead so empty names are filled before the bold pass below
         ' builds fonts from them.
-        Call KanriRead()    'ファイル読み込み
         Call FONT_RD() '親フォントセット
         If BF_Bold(0) = True Then
             LB1.Font = New Font(BF_Name(0), 48, FontStyle.Bold)

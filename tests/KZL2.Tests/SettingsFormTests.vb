@@ -81,8 +81,10 @@ Public Class SettingsFormTests
     Public Sub BoxAndPictureScreensRegisterTheirColours()
         FreshGame()
         BF_Bcol(1) = 255 : C7_Win1 = 65280 : KanriSet()
+        BF_Bcol(1) = 0      '登録していない変更
         Dim f As New kzc_gam
         f.Show()
+        Assert.Equal(ColorTranslator.FromWin32(255).ToArgb(), f.PIC2.BackColor.ToArgb())
         Answering(Sub() f.CmdUpd.PerformClick())
         For syu As Short = 3 To 5
             OpSyu = syu
@@ -107,6 +109,19 @@ Public Class SettingsFormTests
         Dim built = File.GetLastWriteTime(ExeFile("drmwork.bmp"))
         Threading.Thread.Sleep(1100)
         OpSyu = 5
+        Process.Start("chattr", "+i " & ExeFile("drmwork.bmp")).WaitForExit()     '保存できないドラム画像
+        Dim h As New kkk_gamset2
+        h.Show()
+        Try
+            Answering(Sub() h.CmdUpd.PerformClick())
+        Finally
+            Process.Start("chattr", "-i " & ExeFile("drmwork.bmp")).WaitForExit()
+        End Try
+        Assert.True(Said("保存できません"))
+        Assert.False(Said("登録しました"))
+        KanriRead()
+        Assert.False(GamUpd5)
+        h.Close()
         Dim g As New kkk_gamset2
         g.Show()
         Assert.Equal("抽選5 - 画像", g.Text)
