@@ -65,6 +65,7 @@ Public Class k_tr1
             FileClose(FNo)
             buf = MsgBox("作成しました!", MsgBoxStyle.Information, "結果")
         Catch ex As Exception
+            FileClose(FNo)
             MsgBox(ex.Message, MsgBoxStyle.Critical, "CSV出力エラー")
         End Try
     End Sub
@@ -127,6 +128,7 @@ Public Class k_tr1
 
         FileClose(fno)
         FileOpen(fno, LogFlName, OpenMode.Random, , , Len(RTINFO))
+        ofno = FreeFile()       'ログを開いてから出力用の番号を取る
 
         FileClose(ofno)
         FileOpen(ofno, FLname5, OpenMode.Output)
