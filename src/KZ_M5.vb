@@ -607,7 +607,7 @@ ErrFile:
                 Case 2    '	ドラム回転中
 
                     停止 = timeGetTime()    'Aziは本体ではずし
-                    経過 = (停止 - 開始) / 1000
+                    経過 = ((CLng(停止) - CLng(開始)) And &HFFFFFFFFL) / 1000
                     ' timeGetTime counts milliseconds, so 経過 is in seconds. The spin goes on until
                     ' StpTime seconds have passed or a stop key or click sets KeySX.
                     If 経過 > StpTime Or KeySX Then
@@ -755,7 +755,7 @@ ErrFile:
             If FcEnd = True Then Exit Sub
 
             停止2 = timeGetTime()    'Aziは本体ではずし
-            経過2 = (停止2 - 開始2) / 1000
+            経過2 = ((CLng(停止2) - CLng(開始2)) And &HFFFFFFFFL) / 1000
             If 経過2 >= RehTime Then
                 NMX = SDX
 
@@ -1355,7 +1355,7 @@ GoPt3End:
 
         停止3 = timeGetTime()    'Aziは本体ではずし
 
-        経過3 = (停止3 - 開始3) / 1000
+        経過3 = ((CLng(停止3) - CLng(開始3)) And &HFFFFFFFFL) / 1000
 
         If 経過3 >= FrhTime And FlgTst5 = False Then
             PIC1.Visible = True
@@ -1406,7 +1406,7 @@ GoPt3End:
                 Application.DoEvents()
             Loop
             TS1 = TimeGetTime()              '念のため
-            E = TS1 - F
+            E = (CLng(TS1) - CLng(F)) And &HFFFFFFFFL
             If E > 200 Then
                 GInt5 = i
                 GReach5 = Int(0.5 * i)
@@ -1440,7 +1440,7 @@ Mov11:
             Loop
             PIC2.Left = 0
             TS2 = TimeGetTime()              '念のため
-            E = TS2 - F
+            E = (CLng(TS2) - CLng(F)) And &HFFFFFFFFL
             If E > 300 Then
                 GReach6 = Int(0.5 * i)
                 GoTo Mov2

@@ -26,7 +26,7 @@ Module kuzisys
     Public CK_Ositch1 As Boolean    'OSバージョン一致
     Public CK_Ositch2 As Boolean    'コンピュータ名一致
     Public nStart, nEnd As Long
-    Public Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Public Declare Function timeGetTime Lib "winmm.dll" () As UInteger     'DWORD（32ビット）
     ''' <summary>
     ''' Waits at least NM milliseconds while pumping messages so the UI stays live. Both exits set
     ''' skp, so the result is always True.
@@ -37,7 +37,7 @@ Module kuzisys
         nStart = timeGetTime()
         Do
             nEnd = timeGetTime()
-            If (nEnd - nStart) > NM Then
+            If ((nEnd - nStart) And &HFFFFFFFFL) > NM Then    '1周（約49.7日）しても差は32ビットで取る
                 skp = True
                 Exit Do
             End If
