@@ -1135,7 +1135,9 @@ RchPt2RET:
                     End If
 
                 Case 2		'　コマ合わせ
-                    If (Math.Abs(NTop + Vdat(N2)) <= TopSpeed) And (Math.Abs(NTop) > Vdat(N2)) Then
+                    ' As in the forward pass, the window is just past the target, so the slowdown
+                    ' comes one lap later; here that is where ZanNum has just wrapped to a full lap.
+                    If ZanNum >= HeGK - TopSpeed Then
                         DrmActLevel2 = 3
 
                     End If

@@ -114,6 +114,31 @@ Public Class DrawTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub Draw5ReversePassSlowsDownOnlyInItsLastFrames()
+        FreshGame()
+        Dim f As New KZ_M5
+        f.Show()
+        GReach5 = 0
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim top = CInt(GetType(KZ_M5).GetField("TopSpeed", flags).GetValue(f))
+        ' At full speed, two steps before frame 1: the second step lands on it exactly.
+        GetType(KZ_M5).GetField("NTopAdd", flags).SetValue(f, CSng(top))
+        GetType(KZ_M5).GetField("NTop", flags).SetValue(f, -CLng(GAM_H) - 2 * top)
+        f.PIC1.Top = -CInt(GAM_H) - 2 * top
+        Dim halfSpeed = 0
+        Dim last = f.PIC1.Top
+        AddHandler f.PIC1.LocationChanged, Sub()
+                                               Dim d = Math.Abs(f.PIC1.Top - last)
+                                               If d > top / 4 AndAlso d < top * 3 / 4 Then halfSpeed += 1
+                                               last = f.PIC1.Top
+                                           End Sub
+        GetType(KZ_M5).GetMethod("ReachPt3", flags).Invoke(f, {0, 1})
+        Assert.Equal(-CInt(GAM_H), f.PIC1.Top)
+        Assert.True(halfSpeed <= 1.5 * GAM_H / (top / 2), CStr(halfSpeed))
+        f.Close()
+    End Sub
+
     ' Shows a draw screen as the menu does and presses Escape when pressNow says so (a 強制終了 box is
     ' answered Yes). A ShowDialog still waiting after 20 s is ended by an exception.
     Private Shared Sub ShowAndEscape(ByVal f As Object, ByVal pressNow As Func(Of Boolean))
