@@ -88,6 +88,7 @@ Public Class Ata_hyo
             LB1.Left = Me.Width - 300
             LB1.Width = 300
             LB1.Text = ("マウスの右ボタンで戻る！")
+        Else
             LB1.Visible = False
         End If
 

@@ -232,10 +232,11 @@ L0:
         Else
             TstR1 = False
             ' TMR5 is not stopped here. Its next tick sees TstR1 False, stops itself and makes LX1
-            ' visible again.
+            ' visible again; LX1 is shown here too, as the flash test may have stopped TMR5.
             If kzmain.OpSyu = 1 Then
                 Me.TMR1.Enabled = False
             End If
+            Me.LX1.Visible = True
             Me.CmdTst1.Text = "テスト(&Q)"
         End If
 
@@ -377,9 +378,9 @@ L0:
         LX2.ForeColor = PicBK(3).BackColor
         LX3.BackColor = PicCK(6).BackColor
         LX3.ForeColor = PicBK(6).BackColor
-        ' In modes 1 and 2 the LX1 and LX2 previews use the BF_ colours, not the swatch defaults
-        ' just set.
-        If kzmain.OpSyu = 1 Or kzmain.OpSyu = 2 Then
+        ' In modes 2 and 3 the LX1 and LX2 previews use the BF_ colours, not the swatch defaults
+        ' just set, as in Load.
+        If kzmain.OpSyu = 2 Or kzmain.OpSyu = 3 Then
             Me.LX1.BackColor = ColorTranslator.FromWin32(kzmain.BF_Bcol(0))
             Me.LX1.ForeColor = ColorTranslator.FromWin32(kzmain.BF_Tcol(0))
             Me.LX2.BackColor = ColorTranslator.FromWin32(kzmain.BF_Bcol(0))
@@ -401,8 +402,10 @@ L0:
             ' Rnd() is below 1, so L1 is 0 to 4 and can pick any of the five HyoDat texts.
             L1 = Int(Rnd() * 5)
             LX1.Text = HyoDat(L1)
-            LX1.BackColor = ColorTranslator.FromWin32(kzmain.BF_Bcol(0))
-            LX1.ForeColor = ColorTranslator.FromWin32(kzmain.BF_Tcol(0))
+            If kzmain.OpSyu <> 1 Then       'モード1の色はTMR1が変える
+                LX1.BackColor = ColorTranslator.FromWin32(kzmain.BF_Bcol(0))
+                LX1.ForeColor = ColorTranslator.FromWin32(kzmain.BF_Tcol(0))
+            End If
 
         End If
 

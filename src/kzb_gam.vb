@@ -87,13 +87,14 @@ L0:
                 Col_Win_Name = .Font.Name
                 Col_Win_Bold = .Font.Bold
                 Col_Win_Italic = .Font.Italic
-            End If
 
-            ' Italic is saved but not restored on load, so the user is warned.
-            If Col_Win_Italic = True Then
-                A = MsgBox("斜体の設定は無効です。", MsgBoxStyle.Exclamation, "設定注意")
+                ' Italic is saved but not restored on load, so the user is warned.
+                If Col_Win_Italic = True Then
+                    A = MsgBox("斜体の設定は無効です。", MsgBoxStyle.Exclamation, "設定注意")
+                End If
             End If
         End With
+        FD.Dispose()
     End Sub
 
     ''' <summary>

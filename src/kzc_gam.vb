@@ -82,13 +82,13 @@ ErrH:
                 BF_Name(0) = .Font.Name
                 BF_Bold(0) = .Font.Bold
                 BF_Italic(0) = .Font.Italic
+                ' Load builds only bold or regular fonts, so italic never shows.
+                If BF_Italic(0) = True Then
+                    ret = MsgBox("斜体の設定は無効です。", MsgBoxStyle.Exclamation, "設定注意")
+                End If
             End If
         End With
-        ' This checks the stored flag, so a cancelled dialog still warns if italic was chosen
-        ' earlier. Load builds only bold or regular fonts, so italic never shows.
-        If BF_Italic(0) = True Then
-            ret = MsgBox("斜体の設定は無効です。", MsgBoxStyle.Exclamation, "設定注意")
-        End If
+        a.Dispose()
     End Sub
 
     Private Sub BT4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BT4.Click
@@ -137,11 +137,12 @@ ErrH:
                 BF_Name(1) = .Font.Name
                 BF_Bold(1) = .Font.Bold
                 BF_Italic(1) = .Font.Italic
+                If BF_Italic(1) = True Then
+                    ret = MsgBox("斜体の設定は無効です。", MsgBoxStyle.Exclamation, "設定注意")
+                End If
             End If
         End With
-        If BF_Italic(1) = True Then
-            ret = MsgBox("斜体の設定は無効です。", MsgBoxStyle.Exclamation, "設定注意")
-        End If
+        a.Dispose()
     End Sub
     Private Sub BT7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BT7.Click
         With ColorDialog1
@@ -189,11 +190,12 @@ ErrH:
                 BF_Name(2) = .Font.Name
                 BF_Bold(2) = .Font.Bold
                 BF_Italic(2) = .Font.Italic
+                If BF_Italic(2) = True Then
+                    ret = MsgBox("斜体の設定は無効です。", MsgBoxStyle.Exclamation, "設定注意")
+                End If
             End If
         End With
-        If BF_Italic(2) = True Then
-            ret = MsgBox("斜体の設定は無効です。", MsgBoxStyle.Exclamation, "設定注意")
-        End If
+        a.Dispose()
     End Sub
 
     ''' <summary>
