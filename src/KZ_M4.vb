@@ -333,7 +333,9 @@ SLT_NM_START:
         PIC1.Width = GAM_W
         Dim fs As New FileStream(My.Application.Info.DirectoryPath & "\drmwork.bmp", FileMode.Open)
 
-        PIC1.Image = Image.FromStream(fs)
+        Dim img As Image = Image.FromStream(fs)
+        PIC1.Image = New Bitmap(img)        '複製してからストリームを閉じる
+        img.Dispose()
         fs.Close()
         HeGK = GAM_H * Kind
         HeSig = GAM_H

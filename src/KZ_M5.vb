@@ -248,7 +248,7 @@ Public Class KZ_M5
         End If
 
 
-        If e.KeyCode = Keys.Enter And DRMACT = False Then
+        If e.KeyCode = Keys.Enter And DRMACT = False And DisPlayMode = False Then
             DRM_Start()
         ElseIf e.KeyCode = Keys.Tab And DRMACT = True Then ' 変動中    
             '************************************
@@ -410,7 +410,9 @@ Public Class KZ_M5
 
         Dim stream As New FileStream(My.Application.Info.DirectoryPath & "\drmwork.bmp", FileMode.Open)
 
-        PIC1.Image = Image.FromStream(stream)
+        Dim img As Image = Image.FromStream(stream)
+        PIC1.Image = New Bitmap(img)        '複製してからストリームを閉じる
+        img.Dispose()
         stream.Close()
 
         HeGK = GAM_H * Kind    'ドラムトータル高（停止位置１０個）
@@ -553,6 +555,7 @@ ErrFile:
 
 
         LB1.Text = Kcnt1(SDX)
+        LB1.Font = New Font(LB1.Font.FontFamily, PreFTSIZE(SDX), LB1.Font.Style)     'その文字の大きさ
         If StpReach = True Then
             開始2 = timeGetTime()    'Aziは本体ではずし     リーチはCount数とする
             PreNMX = TSdx    'リーチのスタート位置
@@ -886,6 +889,7 @@ ErrFile:
         g.DrawImage(ima2, GAM_W + 1, 1, GAM_W, GAM_H)
         ima2.Dispose()
         g.Dispose()
+        If PIC2.Image IsNot Nothing Then PIC2.Image.Dispose()      '前回のリーチ画像を破棄
         PIC2.Image = bmp
 
 

@@ -104,7 +104,9 @@ Public Class kkk_gamset1
         If Gexists(Gindex) Then
             LB11.Text = "ファイル名" & " : " & (PFNM(Gindex))
             LB12.Text = "ファイルサイズ : " & Format(FileLen(PFNM(Gindex)), "#,###") & " Byte"
+            Dim OldImg As Image = PIC99.Image
             PIC99.Image = System.Drawing.Image.FromFile(PFNM(Gindex))
+            If OldImg IsNot Nothing Then OldImg.Dispose()       '前の画像ファイルを放す
             LB13.Text = "横 : " & PIC99.Image.Width & " dot"
             LB14.Text = "縦 : " & PIC99.Image.Height & " dot"
 
@@ -127,7 +129,9 @@ Public Class kkk_gamset1
             .RestoreDirectory = True
             If f.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 PFNM(Gindex) = f.FileName
+                Dim OldImg As Image = PicBk(Gindex).Image
                 PicBk(Gindex).Image = System.Drawing.Image.FromFile(PFNM(Gindex))
+                If OldImg IsNot Nothing Then OldImg.Dispose()       '前の画像ファイルを放す
                 Gexists(Gindex) = True
             End If
         End With
@@ -156,6 +160,7 @@ endp:
         A = MsgBox("NO-" & Gindex + 1 & "の画像をクリアしますか？", vbYesNo + vbInformation, "確認")
         If A <> MsgBoxResult.Yes Then Exit Sub
         PFNM(Gindex) = ""
+        If PicBk(Gindex).Image IsNot Nothing Then PicBk(Gindex).Image.Dispose()
         PicBk(Gindex).Image = Nothing : Gexists(Gindex) = False
     End Sub
 
@@ -166,6 +171,7 @@ endp:
         If I <> MsgBoxResult.Yes Then Exit Sub
         For I = 0 To 15
             PFNM(I) = ""
+            If PicBk(I).Image IsNot Nothing Then PicBk(I).Image.Dispose()
             PicBk(I).Image = Nothing : Gexists(I) = False
         Next
     End Sub

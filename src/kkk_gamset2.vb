@@ -70,7 +70,9 @@ Public Class kkk_gamset2
         If Gexists(Gindex) = False Then Exit Sub
         LB11.Text = "ファイル名 : " & PFNM2(Gindex)
         LB12.Text = "ファイルサイズ : " & Format(FileLen(PFNM2(Gindex)), "#,###") & " Byte"
+        Dim OldImg As Image = PIC99.Image
         PIC99.Image = Image.FromFile(PFNM2(Gindex))
+        If OldImg IsNot Nothing Then OldImg.Dispose()       '前の画像ファイルを放す
         ' The size is the image's own pixel size.
         LB13.Text = "横 : " & PIC99.Image.Width & " dot"
         LB14.Text = "縦 : " & PIC99.Image.Height & " dot"
@@ -96,7 +98,10 @@ Public Class kkk_gamset2
                 If xlfd.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     PFNM2(Gindex) = xlfd.FileName
                     ' The preview holds a Bitmap copy of the loaded image.
-                    PicBk(Gindex).Image = New Bitmap(Image.FromFile(PFNM2(Gindex)))
+                    Using img As Image = Image.FromFile(PFNM2(Gindex))
+                        If PicBk(Gindex).Image IsNot Nothing Then PicBk(Gindex).Image.Dispose()
+                        PicBk(Gindex).Image = New Bitmap(img)       '読んだファイルはすぐ放す
+                    End Using
                     Gexists(Gindex) = True
                 End If
             End With
@@ -153,6 +158,7 @@ JP_ERR:
         ii = MsgBox("NO-" & Gindex + 1 & "の画像をクリアしますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "確認")
         If ii = MsgBoxResult.No Then Exit Sub
         PFNM2(Gindex) = ""
+        If PicBk(Gindex).Image IsNot Nothing Then PicBk(Gindex).Image.Dispose()
         PicBk(Gindex).Image = Nothing
         Gexists(Gindex) = False
     End Sub
@@ -163,6 +169,7 @@ JP_ERR:
         If ii = MsgBoxResult.No Then Exit Sub
         For i = 0 To 15
             PFNM2(i) = ""
+            If PicBk(i).Image IsNot Nothing Then PicBk(i).Image.Dispose()
             PicBk(i).Image = Nothing
             Gexists(i) = False
         Next
