@@ -189,7 +189,7 @@ Sun01:
 LOOP1:                              '開始直後に止める対策
         If SyoriNO = 1 Then                                          'ディレーループ部分()
             停止 = timeGetTime()    ' 終了時間を格納---------------------------------------
-            経過 = USETIME + ((CLng(停止) - CLng(開始)) And &HFFFFFFFFL) / 1000           '経過時間を計算
+            経過 = USETIME + TMkeika(開始, 停止) / 1000           '経過時間を計算
             If 経過 >= StpTime Or KeySX = True Then SyoriNO = 2
         End If
         If SyoriNO = 3 Then
@@ -211,7 +211,7 @@ LOOP1:                              '開始直後に止める対策
         End If
         If SyoriNO = 4 Then
             停止2 = timeGetTime()
-            経過2 = ((CLng(停止2) - CLng(開始2)) And &HFFFFFFFFL) / 1000           '経過時間を計算
+            経過2 = TMkeika(開始2, 停止2) / 1000           '経過時間を計算
             If 経過2 >= RehTime Then
                 SyoriNO = 5
             Else
@@ -237,7 +237,7 @@ LOOP1:                              '開始直後に止める対策
         End If
         If SyoriNO = 7 Then                                          'ディレーループ部分()
             停止3 = timeGetTime()       ' 終了時間を格納---------------------------------------
-            経過3 = ((CLng(停止3) - CLng(開始3)) And &HFFFFFFFFL) / 1000           '経過時間を計算
+            経過3 = TMkeika(開始3, 停止3) / 1000           '経過時間を計算
             If 経過3 >= FrhTime Then SyoriNO = 8
         End If
         System.Threading.Thread.Sleep(10)    ' 10msec待機

@@ -85,7 +85,7 @@ Public Class KZ_M4
 SLT_NM_START:
         If SyoriNo = 1 Then
             停止 = timeGetTime
-            経過 = USETIME + ((CLng(停止) - CLng(開始)) And &HFFFFFFFFL) / 1000 ' 計算
+            経過 = USETIME + TMkeika(開始, 停止) / 1000 ' 計算
             If 経過 >= StpTime Or KeySX = True Then SyoriNo = 2
         End If
         If SyoriNo = 3 Then
@@ -103,7 +103,7 @@ SLT_NM_START:
         End If
         If SyoriNo = 4 Then
             停止2 = timeGetTime
-            経過2 = ((CLng(停止2) - CLng(開始2)) And &HFFFFFFFFL) / 1000 ' 計算
+            経過2 = TMkeika(開始2, 停止2) / 1000 ' 計算
             If 経過2 >= RehTime Then SyoriNo = 5
         End If
         Dim DW5 As Long
@@ -131,7 +131,7 @@ SLT_NM_START:
         End If
         If SyoriNo = 7 Then
             停止3 = timeGetTime
-            経過3 = ((CLng(停止3) - CLng(開始3)) And &HFFFFFFFFL) / 1000 ' 計算
+            経過3 = TMkeika(開始3, 停止3) / 1000 ' 計算
             If 経過3 >= FrhTime Then
                 SyoriNo = 8
             End If

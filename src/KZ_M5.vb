@@ -610,7 +610,7 @@ ErrFile:
                 Case 2    '	ドラム回転中
 
                     停止 = timeGetTime()    'Aziは本体ではずし
-                    経過 = ((CLng(停止) - CLng(開始)) And &HFFFFFFFFL) / 1000
+                    経過 = TMkeika(開始, 停止) / 1000
                     ' timeGetTime counts milliseconds, so 経過 is in seconds. The spin goes on until
                     ' StpTime seconds have passed or a stop key or click sets KeySX.
                     If 経過 > StpTime Or KeySX Then
@@ -758,7 +758,7 @@ ErrFile:
             If FcEnd = True Then Exit Sub
 
             停止2 = timeGetTime()    'Aziは本体ではずし
-            経過2 = ((CLng(停止2) - CLng(開始2)) And &HFFFFFFFFL) / 1000
+            経過2 = TMkeika(開始2, 停止2) / 1000
             If 経過2 >= RehTime Then
                 NMX = SDX
 
@@ -1361,7 +1361,7 @@ GoPt3End:
 
         停止3 = timeGetTime()    'Aziは本体ではずし
 
-        経過3 = ((CLng(停止3) - CLng(開始3)) And &HFFFFFFFFL) / 1000
+        経過3 = TMkeika(開始3, 停止3) / 1000
 
         If 経過3 >= FrhTime And FlgTst5 = False Then
             PIC1.Visible = True
@@ -1412,7 +1412,7 @@ GoPt3End:
                 Application.DoEvents()
             Loop
             TS1 = TimeGetTime()              '念のため
-            E = (CLng(TS1) - CLng(F)) And &HFFFFFFFFL
+            E = TMkeika(F, TS1)
             If E > 200 Then
                 GInt5 = i
                 GReach5 = Int(0.5 * i)
@@ -1446,7 +1446,7 @@ Mov11:
             Loop
             PIC2.Left = 0
             TS2 = TimeGetTime()              '念のため
-            E = (CLng(TS2) - CLng(F)) And &HFFFFFFFFL
+            E = TMkeika(F, TS2)
             If E > 300 Then
                 GReach6 = Int(0.5 * i)
                 GoTo Mov2

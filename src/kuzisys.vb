@@ -28,6 +28,13 @@ Module kuzisys
     Public nStart, nEnd As Long
     Public Declare Function timeGetTime Lib "winmm.dll" () As UInteger     'DWORD（32ビット）
     ''' <summary>
+    ''' Milliseconds from one timeGetTime reading to a later one. The difference is taken in 32 bits,
+    ''' so it stays right when the timer wraps (about every 49.7 days).
+    ''' </summary>
+    Public Function TMkeika(ByVal nS As Object, ByVal nE As Object) As Long
+        Return (CLng(nE) - CLng(nS)) And &HFFFFFFFFL
+    End Function
+    ''' <summary>
     ''' Waits at least NM milliseconds while pumping messages so the UI stays live. Both exits set
     ''' skp, so the result is always True.
     ''' </summary>
@@ -37,7 +44,7 @@ Module kuzisys
         nStart = timeGetTime()
         Do
             nEnd = timeGetTime()
-            If ((nEnd - nStart) And &HFFFFFFFFL) > NM Then    '1周（約49.7日）しても差は32ビットで取る
+            If TMkeika(nStart, nEnd) > NM Then
                 skp = True
                 Exit Do
             End If

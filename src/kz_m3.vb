@@ -750,7 +750,7 @@ L0100:    '10400
 L300:
         If SyoriNo = 1 Then
             停止 = timeGetTime()
-            経過 = USETIME + ((CLng(停止) - CLng(開始)) And &HFFFFFFFFL) / 1000
+            経過 = USETIME + TMkeika(開始, 停止) / 1000
 
             If (経過 >= StpTime Or KeySX = True) And SyoriNo = 1 Then SyoriNo = 2
         End If
@@ -770,7 +770,7 @@ L300:
         End If
         If SyoriNo = 4 Then
             停止2 = timeGetTime()
-            経過2 = ((CLng(停止2) - CLng(開始2)) And &HFFFFFFFFL) / 1000
+            経過2 = TMkeika(開始2, 停止2) / 1000
             If 経過2 >= RehTime Then SyoriNo = 5
         End If
 
@@ -798,7 +798,7 @@ L300:
         End If
         If SyoriNo = 7 Then
             停止3 = timeGetTime()
-            経過3 = ((CLng(停止3) - CLng(開始3)) And &HFFFFFFFFL) / 1000
+            経過3 = TMkeika(開始3, 停止3) / 1000
             If 経過3 >= (FrhTime) Then SyoriNo = 8
         End If
 
