@@ -138,8 +138,8 @@ Public Class Ata_hyo
             Lbbx(i).Font = New Font(Lbbx(0).Font.Name, sizef, Lbbx(0).Font.Style)
             Lbbz(i).Font = New Font(Lbbx(0).Font.Name, sizef, Lbbx(0).Font.Style)
 
-            Trm1 = A_string.Right("    " & Str(kzmain.KAK1(i)), 4)
-            Trm2 = "(" & A_string.Right("      " & Str(kzmain.KAK2(i)), 4) & ")"
+            Trm1 = Strings.Right("    " & Str(kzmain.KAK1(i)), 4)
+            Trm2 = "(" & Strings.Right("      " & Str(kzmain.KAK2(i)), 4) & ")"
 
             Select Case i
                 Case 0
@@ -215,8 +215,8 @@ Public Class Ata_hyo
             Lbbz(i).Width = CType(9 * Wt / 40, Integer)
 
 
-            Trm1 = A_string.Right("     " & Str(kzmain.KAK1(i)), 4)
-            Trm2 = "(" & A_string.Right("     " & Str(kzmain.KAK2(i)), 4) & ")"
+            Trm1 = Strings.Right("     " & Str(kzmain.KAK1(i)), 4)
+            Trm2 = "(" & Strings.Right("     " & Str(kzmain.KAK2(i)), 4) & ")"
 
             Select Case i
                 Case 0

@@ -50,7 +50,7 @@ Public Class k_tr1
             FileName = SaveFileDialog1.FileName
             ' The four-space pad gives even a short name at least four characters. For example,
             ' "a" becomes "    A", whose last four are "   A", so ".CSV" is appended.
-            If UCase(A_string.Right("    " & FileName.ToUpper, 4)) <> ".CSV" Then FileName = FileName & ".CSV"
+            If UCase(Strings.Right("    " & FileName.ToUpper, 4)) <> ".CSV" Then FileName = FileName & ".CSV"
             ' An empty name becomes ".CSV" at the previous step, so this check stops the write.
             If UCase(FileName) = ".CSV" Then
                 MsgBox("ﾌｧｨﾙ名がありません！")

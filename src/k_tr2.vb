@@ -45,7 +45,7 @@ Public Class k_tr2
                 確率ADJ()
                 SimNo = SimNo + 1
                 SimAta(SDX) = SimAta(SDX) + 1
-                List1.Items.Add(A_string.Right("      " & Str(SimNo), 5) & "  " & A_string.Right("  " & Str(SDX + 1), 2) & "  " & ReachMark() & "  " & Kcnt1(SDX))
+                List1.Items.Add(Strings.Right("      " & Str(SimNo), 5) & "  " & Strings.Right("  " & Str(SDX + 1), 2) & "  " & ReachMark() & "  " & Kcnt1(SDX))
             Loop
         Finally
             '抽選データを元に戻す
@@ -58,7 +58,7 @@ Public Class k_tr2
 
         '種類ごとに抽選数 / 残り本数
         For n = 0 To Kind - 1
-            List2.Items.Add(A_string.Right("  " & Str(n + 1), 2) & "  " & Kcnt1(n) & " : " & SimAta(n) & " / " & (KAK1(n) - KAK2(n)))
+            List2.Items.Add(Strings.Right("  " & Str(n + 1), 2) & "  " & Kcnt1(n) & " : " & SimAta(n) & " / " & (KAK1(n) - KAK2(n)))
         Next n
     End Sub
 End Class

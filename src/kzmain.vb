@@ -332,13 +332,13 @@ Module kzmain
         ' Str puts a leading space before a non-negative number. Dropping the first character
         ' removes it, so 42 gives "42".
         BF = Str(NM)
-        FNS = XString.Right(BF, Len(BF) - 1)
+        FNS = Strings.Right(BF, Len(BF) - 1)
     End Function
     Function FNSX(ByVal NM As Long) As String
         Dim BF As String
         ' This works the same as FNS, but for Long values.
         BF = Str(NM)
-        FNSX = XString.Right(BF, Len(BF) - 1)
+        FNSX = Strings.Right(BF, Len(BF) - 1)
     End Function
 
     Sub CntiChange()
