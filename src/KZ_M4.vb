@@ -61,7 +61,7 @@ Public Class KZ_M4
         ' Checked before spinning, so no draw starts once none remain.
         If Zansuu <= 0 Then
             Dim intRetCode As Integer
-            intRetCode = MsgBox("残り本数がなくなりました。" & Chr(13) & Chr(10) & "ソフトを終了します。", MsgBoxStyle.Information, "終了")
+            intRetCode = MsgBox("残り本数がなくなりました。" & vbCrLf & "ソフトを終了します。", MsgBoxStyle.Information, "終了")
             Me.Close()
             Exit Sub
         End If

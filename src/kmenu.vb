@@ -50,7 +50,7 @@ Public Class kmenu
 
         ' Dir returns only the file name when the file exists, so any other result means no
         ' settings file. UCase keeps a differently cased name on disk from counting as missing.
-        kzkrec = UCase(Dir(EncNam, 0))
+        kzkrec = UCase(Dir(EncNam, FileAttribute.Normal))
 
         If kzkrec <> "KANKYOU.REC" Then
 

@@ -56,11 +56,10 @@ KanriREC:
     Public Sub GamenHWChek()
         Dim ang As Long
         画面変更 = False
-        ' GetSystemMetrics indexes 0 and 1 give the primary screen's width and height in pixels.
-        If BS_GAM_W <> GetSystemMetrics(0) Then
+        If BS_GAM_W <> GetSystemMetrics(SM_CXSCREEN) Then
             画面変更 = True
         End If
-        If BS_GAM_H <> GetSystemMetrics(1) Then
+        If BS_GAM_H <> GetSystemMetrics(SM_CYSCREEN) Then
             画面変更 = True
         End If
         If 画面変更 Then

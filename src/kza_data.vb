@@ -103,8 +103,8 @@ Public Class kza_data
         Dim yuki As Long
         Dim rc As Short
 
-        yuki = MsgBox("設定を登録しますか？", vbYesNo + 64 + 0, "確認")
-        If yuki <> 6 Then Exit Sub
+        yuki = MsgBox("設定を登録しますか？", vbYesNo + vbInformation, "確認")
+        If yuki <> vbYes Then Exit Sub
         '種類数が今までと変わったら
         If Kind <> Val(TxtH1.Text) Then
             GamUpd3 = False
@@ -232,7 +232,7 @@ Public Class kza_data
     Private Sub CmdNor_Click(sender As Object, e As EventArgs) Handles CmdNor.Click
         Dim idx As Short
         Dim rc As Long
-        rc = MsgBox("表示を既定値にしますか？", vbYesNo + 64, "確認")
+        rc = MsgBox("表示を既定値にしますか？", vbYesNo + vbInformation, "確認")
         If rc = vbNo Then Exit Sub
 
         Controls(TxtCtl1(0)).Text = "１等"

@@ -148,7 +148,7 @@ Module kzmain
 
     '管理データ（120142文字)
     '公開抽選データ(16000)  8*(78 +120 +74 +1900+32)+12 = 16000
-    Public DisPlayMode As Boolean 'ui_monitor3
+    Public DisPlayMode As Boolean
 
     Public KidouMode As Integer
     Public GAM_W As Long
@@ -157,7 +157,7 @@ Module kzmain
     Public DRM_H As Long
 
     Public RollSpeedCheck As Boolean '2014.03.25
-    Public RollCall As Integer 'ui_monitor3
+    Public RollCall As Integer
 
     Public SND1 As String
     Public SND2 As String
@@ -275,7 +275,7 @@ Module kzmain
     Public GamW3 As Integer
     Public OpSyu As Short
 
-    Public InitEndFlg As Boolean  'ui_monitor3
+    Public InitEndFlg As Boolean
     Public LogUse As Boolean
     Public FlgTst41 As Boolean
     Public TstGint4 As Integer
@@ -534,8 +534,8 @@ L0:
         FileOpen(GIX1, fff, OpenMode.Output)
 
         '画面サイズの記録（初期値）
-        GAM_W = GetSystemMetrics(0)
-        GAM_H = GetSystemMetrics(1)
+        GAM_W = GetSystemMetrics(SM_CXSCREEN)
+        GAM_H = GetSystemMetrics(SM_CYSCREEN)
         BS_GAM_W = CInt(GAM_W)
         BS_GAM_H = CInt(GAM_H)
 
@@ -945,8 +945,8 @@ L0:
         Next n
 
         '画面サイズの記録（初期値）
-        GAM_W = GetSystemMetrics(0)
-        GAM_H = GetSystemMetrics(1)
+        GAM_W = GetSystemMetrics(SM_CXSCREEN)
+        GAM_H = GetSystemMetrics(SM_CYSCREEN)
         BS_GAM_W = CInt(GAM_W)
         BS_GAM_H = CInt(GAM_H)
 
