@@ -287,7 +287,7 @@ SLT_NM_START:
             Test_Run = False
             Cursor = New Cursor(My.Application.Info.DirectoryPath + "\go.ico")
             Call GamenSet_BOX()
-            GamemSet_AtaTxt()
+            GamenSet_AtaTxt()
             Call SetAll_Click(Me)
         Catch ERE As Exception
             IRET = MsgBox(ERE.Message, MsgBoxStyle.Critical, "LOAD ERR")
@@ -348,7 +348,7 @@ GamenSet_BOX2:
         Call ReMoveDirect()
         End
     End Sub
-    Private Sub GamemSet_AtaTxt()
+    Private Sub GamenSet_AtaTxt()
         Dim BsH As Long
         Dim BsW As Long
         Dim PadTB As Integer

@@ -306,7 +306,7 @@ Public Class KZ_M5
 
             GamenSet_BOX()    'ドラム画面セット
 
-            GamemSet_AtaTxt()
+            GamenSet_AtaTxt()
 
 
             SetAll_Click(Me)
@@ -1282,7 +1282,7 @@ GoPt3End:
 
     End Sub
 
-    Private Sub GamemSet_AtaTxt()
+    Private Sub GamenSet_AtaTxt()
 
         Dim PicW As Long
         Dim PicH As Long

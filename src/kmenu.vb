@@ -5,7 +5,7 @@ Public Class kmenu
     End Sub
 
     Dim BackGamName As String
-    Private Sub bmenu_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub kmenu_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         ' A start mode of 1 to 5 keeps the menu hidden and opens that draw game straight away in
         ' the Select below.

@@ -26,14 +26,14 @@ Public Class kz_m2
     Private Sub kz_m2_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Disposed
         KidouMode = 0
     End Sub
-    Private Sub kmain_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub kz_m2_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         SndSTP()
     End Sub
     Public Shadows Function ShowDialog() As DialogResult
         ShowDialog = MyBase.ShowDialog()
         Dispose()       '抽選中に閉じても、ShowDialogが戻ってから破棄する
     End Function
-    Private Sub main2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub kz_m2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
         If e.KeyCode = Keys.Escape Then
             If DRMACT Then
@@ -83,7 +83,7 @@ Public Class kz_m2
 
     End Sub
 
-    Private Sub kmain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub kz_m2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         SetStyle(ControlStyles.DoubleBuffer, True)
         SetStyle(ControlStyles.UserPaint, True)

@@ -30,11 +30,11 @@ L0:
         End If
     End Sub
 
-    Private Sub bin_init_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub kz_sok_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Me.Dispose()
     End Sub
 #End Region
-    Private Sub bin_init_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub kz_sok_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Equal counts mean nothing has been drawn yet. Honsuu 10 with Zansuu 4 shows "(6/10)".
         If Honsuu = Zansuu Then
             '新規ゲーム

@@ -14,7 +14,7 @@ Public Class kzb_frs
     Dim Tflg6 As Boolean
     Dim Tflg15 As Boolean
     Dim Tflg16 As Boolean
-    Private Sub bin_mov_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub kzb_frs_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
     End Sub
 

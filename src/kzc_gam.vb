@@ -5,7 +5,7 @@ Public Class kzc_gam
     ''' Disposes the form as soon as it closes, so an instance must not be shown again after
     ''' closing.
     ''' </summary>
-    Private Sub bin_col_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub kzc_gam_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Dispose()
     End Sub
 

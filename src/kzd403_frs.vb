@@ -5,7 +5,7 @@ Public Class kzd403_frs
 
     Dim SC5 As Short
 
-    Private Sub bin_mov_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub kzd403_frs_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Dispose()
     End Sub
 
@@ -32,7 +32,7 @@ L0:
         SC1 = MsgBox("登録時エラー！ " & vbNewLine & Err.Description, vbExclamation, "動作設定")
     End Sub
 
-    Private Sub kzb_frs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub kzd403_frs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The track bars accept only 1 to 100, so a stored value outside that range makes this
         ' assignment throw, and it sits outside the Try.
         TR1.Value = GInt4
