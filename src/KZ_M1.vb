@@ -265,8 +265,7 @@ LOOP1:                              '開始直後に止める対策
         'その後、背景色変化
         Me.BackColor = ColorTranslator.FromWin32(CInt(Col_Win1))
         Lbbs(NMX).ForeColor = ColorTranslator.FromWin32(CInt(Col_Win2))
-        Dim SBX As Boolean
-        SBX = TMwaitMM(1000 * FrzTime)     ' 待機
+        TMwaitMM(1000 * FrzTime)     ' 待機
         If Not Visible Then Exit Sub   '待機中に閉じていたら終了
 
         DRMACT = False

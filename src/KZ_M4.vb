@@ -160,10 +160,9 @@ SLT_NM_START:
         If SyoriNo <> 9 Then GoTo SLT_NM_START
 
         Cursor = Cursors.No
-        Dim IRetTM As Boolean
         ' FrzTime is in seconds; 3 gives a 3000 ms hold on the result before input is accepted
         ' again.
-        IRetTM = TMwaitMM(1000 * FrzTime)
+        TMwaitMM(1000 * FrzTime)
         DW5 = DrmHyo(NMX)
         DRMACT = False
         KeySX = False
@@ -195,7 +194,6 @@ SLT_NM_START:
     End Function
 
     Private Sub KZ_M4_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        Dim i As Integer
         ' In a test mode any key only closes the form.
         If FlgTst41 = True Or FlgTst42 = True Or FlgTst4 = True Then
             Me.Close()                                               'テスト中はキーは効かない。
@@ -351,9 +349,6 @@ GamenSet_BOX2:
     Private Sub GamenSet_AtaTxt()
         Dim BsH As Long
         Dim BsW As Long
-        Dim PadTB As Integer
-        Dim PadLR As Integer
-        Dim Ident As Integer
         Dim Nx As Integer
 
         Dim i As Integer

@@ -324,8 +324,7 @@ Public Class KZ_M5
             For j As Int16 = 0 To 2
                 DrmMovTest()
 
-                Dim BB As Long
-                BB = TMwaitMM(500)
+                TMwaitMM(500)
                 Application.DoEvents()
             Next
 
@@ -585,8 +584,7 @@ ErrFile:
         Do While True
             If FcEnd = True Then Exit Do
             If GInt5 > 0 Then
-                Dim BB1 As Long
-                BB1 = TMwaitMM(GInt5)
+                TMwaitMM(GInt5)
             End If
             ' ZanNum is the distance still to roll to frame TSdx, wrapping once round the lap.
             ' With GAM_H 600 and Kind 10, HeGK is 6000; at NTop -4200 aiming for Vdat 1800 it is
@@ -778,7 +776,7 @@ ErrFile:
                         ' SDX here before PIC2 is hidden.
                         PIC1.Top = -Vdat(SDX)
                         NTop = -Vdat(SDX)
-                        BB = TMwaitMM(300)
+                        TMwaitMM(300)
                         PIC2.Visible = False
 
                     Case Else
@@ -801,7 +799,7 @@ ErrFile:
                     Application.DoEvents()
                 Loop
 
-                BB = TMwaitMM(300)
+                TMwaitMM(300)
 
                 Call SndSTP()                '4 リーチ停止 
                 Call SndGO(Kcnt2(SDX) + 1)    '　Pr4−2停止
@@ -909,8 +907,7 @@ ErrFile:
 
 
             If GReach5 > 0 Then
-                Dim BB1 As Long
-                BB1 = TMwaitMM(GReach5)
+                TMwaitMM(GReach5)
             End If
             If Vdat(N2) - Math.Abs(NTop) >= 0 Then
                 ZanNum = Vdat(N2) - Math.Abs(NTop)
@@ -1014,8 +1011,7 @@ RCHPT1END:
                 GoTo RchPt2RET
             End If
             If GReach6 > 0 Then
-                Dim BB1 As Long
-                BB1 = TMwaitMM(GReach6)
+                TMwaitMM(GReach6)
             End If
 
 
@@ -1117,8 +1113,7 @@ RchPt2RET:
         Do While True
             If FcEnd = True Then GoTo GoPt3End
             If GReach5 > 0 Then
-                Dim BB1 As Long
-                BB1 = TMwaitMM(GReach5)
+                TMwaitMM(GReach5)
             End If
 
             ' This pass rolls the other way, with NTop growing, so the distance and the wrap are
@@ -1225,11 +1220,10 @@ GoPt3End:
 
 
     Private Sub DRM_Stop()
-        Dim A As Long
 
         ' The drum stays still for FrzTime seconds before input is accepted again. DRMACT is still
         ' True during the wait, so Escape asks first and Enter does not start a draw.
-        A = TMwaitMM(1000 * FrzTime)
+        TMwaitMM(1000 * FrzTime)
         DRMACT = False
         KeySX = False
         DrmActLevel = 0
@@ -1402,7 +1396,7 @@ GoPt3End:
 
             NTop = 0
             Do Until False
-                BB = TMwaitMM(i)
+                TMwaitMM(i)
 
                 NTop = NTop - NTopAdd
                 If NTop < 0 - Vdat(1) Then Exit Do
@@ -1435,7 +1429,7 @@ Mov11:
 
             NTop = 0
             Do Until False
-                BB = TMwaitMM(i)
+                TMwaitMM(i)
 
                 NTop = NTop - NTopAdd
                 If NTop < 0 - GAM_W Then Exit Do
@@ -1461,7 +1455,6 @@ Mov2:
     End Sub
 
     Private Sub DrmMovTest1()
-        Dim BB As Long
 
 
         UseStop = True
@@ -1473,7 +1466,7 @@ Mov2:
         Do
             If FcEnd = True Then Exit Sub
             If TstWait > 0 Then
-                BB = TMwaitMM(TstWait)
+                TMwaitMM(TstWait)
             End If
 
             If NTopAdd < TopSpeed Then
@@ -1505,7 +1498,7 @@ Mov2:
         ' PIC2 slides from frame Kind - 1 to frame 0 and back, every 300 ms, until FcEnd is set.
         Do
             If FcEnd = True Then Exit Do
-            BB = TMwaitMM(300)
+            TMwaitMM(300)
 
 
             TRTN = ReachPt2(Kind - 1, 0, False)

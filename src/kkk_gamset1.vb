@@ -110,7 +110,7 @@ Public Class kkk_gamset1
             LB13.Text = "横 : " & PIC99.Image.Width & " dot"
             LB14.Text = "縦 : " & PIC99.Image.Height & " dot"
 
-            Dim WW As Long, WH As Long, SW As Long, SH As Long, HR As Single
+            Dim WW As Long, WH As Long
             ' The size is the image's own pixel size.
             WW = PIC99.Image.Width
             WH = PIC99.Image.Height
@@ -165,7 +165,6 @@ endp:
     End Sub
 
     Private Sub CmdClr2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdClr2.Click
-        Dim A As Short
         Dim I As Short
         I = MsgBox("すべての画像をクリアしますか？", vbYesNo + vbInformation, "確認")
         If I <> MsgBoxResult.Yes Then Exit Sub

@@ -15,7 +15,6 @@ Public Class kmenu
         Dim Midasitext As String
         Dim Honbuntext As String
         Dim kzkrec As String
-        Dim FileNumber As Short
 
         Dim x As Boolean
 
@@ -41,7 +40,7 @@ Public Class kmenu
         ' End stops the process at once, so no FormClosed or other close handlers of this form run
         ' for the second copy.
         If PrevInstance() Then
-            FileNumber = MsgBox("くじらだは既に起動されています！", vbInformation, "二重起動の禁止")
+            MsgBox("くじらだは既に起動されています！", vbInformation, "二重起動の禁止")
             End
         End If
 
@@ -54,8 +53,8 @@ Public Class kmenu
 
         If kzkrec <> "KANKYOU.REC" Then
 
-            FileNumber = MsgBox("環境設定ファイルが見つかりません!" & vbNewLine &
-                                "新規に作成します。", MsgBoxStyle.Exclamation, "環境ファイルがない")
+            MsgBox("環境設定ファイルが見つかりません!" & vbNewLine &
+                   "新規に作成します。", MsgBoxStyle.Exclamation, "環境ファイルがない")
             ' Default settings are set up here before the reads below, so a first run still has
             ' data to load. The draw data comes first: KanriInit's drum dialogs read it.
             DataInit()
@@ -84,8 +83,8 @@ Public Class kmenu
             Midasitext = "<< インストール / 初期設定要求 >>"
             Honbuntext = "パソコンの環境にソフトウェアの設定を合わせます。"
 
-            FileNumber = MsgBox(Midasitext & vbNewLine & Honbuntext,
-                                MsgBoxStyle.Information, "くじらだライト")
+            MsgBox(Midasitext & vbNewLine & Honbuntext,
+                   MsgBoxStyle.Information, "くじらだライト")
             DataInit()
             KanriInit()
             CL_KEISAN_SOK()
@@ -116,7 +115,7 @@ Public Class kmenu
 
 StartError:
 
-        FileNumber = MsgBox(ErrGet, vbCritical, "起動エラー")
+        MsgBox(ErrGet, vbCritical, "起動エラー")
         Resume LoadEnd
 LoadEnd:
 

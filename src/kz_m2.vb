@@ -194,9 +194,9 @@ Public Class kz_m2
 
     Private Sub GamenSet_TXT()
 
-        Dim I, N, K As Integer
+        Dim I, K As Integer
         Dim WWW, HHH As Long
-        Dim HOSEI1, STSIZEMIN, TSIZE3 As Integer
+        Dim HOSEI1, STSIZEMIN As Integer
         WWW = pics1(0).Width
         HHH = pics1(0).Height
 
@@ -564,10 +564,9 @@ Public Class kz_m2
 
         Me.Cursor = System.Windows.Forms.Cursors.No
 
-        Dim NX1 As Boolean
         ' This holds the result for FrzTime seconds, for example FrzTime 3 waits 3000 ms, before
         ' style 2 is set.
-        NX1 = TMwaitMM(1000 * FrzTime)
+        TMwaitMM(1000 * FrzTime)
         NUMBER = MGSet(NMX, 2)
         DRMACT = False : KeySX = False : UseStart = True
         Dim sPath2 As String
