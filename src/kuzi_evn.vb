@@ -10,33 +10,33 @@ Public Class kuzi_evn
 
         Dim str1 As String = "OS Version : " & _
                System.Environment.OSVersion.ToString()
-        Dim str2 As String = "My Path : " & System.Environment.CurrentDirectory.ToString()
-        Dim str3 As String = "ﾏｼﾝ名 : " & System.Environment.MachineName.ToString()
-        Dim str4 As String = "SYSTEM DIR : " & System.Environment.SystemDirectory.ToString()
+        Dim str2 As String = "My Path : " & System.Environment.CurrentDirectory
+        Dim str3 As String = "ﾏｼﾝ名 : " & System.Environment.MachineName
+        Dim str4 As String = "SYSTEM DIR : " & System.Environment.SystemDirectory
         Dim str5 As String = str1 & vbCrLf & str2 & vbCrLf & str3 & vbCrLf & str4
         Dim iRet As Long
         iRet = MsgBox(str5, MsgBoxStyle.Information)
 
-        Dim incDiskSize, inxDiskSerial, inxPname, inxPid, inxBoadPrd, inxBoadVer As String
-        Dim inxosVer, inxInstDate, inxNowil1, inxNowil2, inxNowil11, inxNowil12, inxNowil13, inxNowil14 As String
-        incDiskSize = "DiskSize:" & SK_DiskSize & vbCrLf
+        Dim inxDiskSize, inxDiskSerial, inxPname, inxPid, inxBoadPrd, inxBoadVer As String
+        Dim inxOSVer, inxInstDate, inxOsitch1, inxOsitch2, inxModel, inxMemry, inxCID1, inxCID2 As String
+        inxDiskSize = "DiskSize:" & SK_DiskSize & vbCrLf
         inxDiskSerial = "DiskSerial:" & SK_DiskSerial & vbCrLf
         inxPname = "Pname:" & SK_Pname & vbCrLf
         inxPid = "Pid:" & SK_Pid & vbCrLf
         inxBoadPrd = "BoadPrd:" & SK_BoadPrd & vbCrLf
         inxBoadVer = "BoadVer:" & SK_BoadVer & vbCrLf
-        inxosVer = "OSVER:" & SK_OSVER & vbCrLf
+        inxOSVer = "OSVER:" & SK_OSVER & vbCrLf
         inxInstDate = "OSInstDate:" & SK_OSInstDate & vbCrLf
-        inxNowil1 = "Ositch1:" & CK_Ositch1 & vbCrLf
-        inxNowil2 = "Ositch2:" & CK_Ositch2 & vbCrLf
-        inxNowil11 = "Model:" & SK_Model & vbCrLf
-        inxNowil12 = "Memry:" & SK_Memry & vbCrLf
-        inxNowil13 = "CID1:" & SK_CID1 & vbCrLf
-        inxNowil14 = "CID2:" & SK_CID2 & vbCrLf
-        Dim msk As String
-        msk = "Serial:" & SK_OSSerial
-        iRet = MsgBox(incDiskSize & inxDiskSerial & inxPname & inxPid & inxBoadPrd & inxBoadVer & inxosVer & _
-                      inxInstDate & inxNowil1 & inxNowil2 & inxNowil11 & inxNowil12 & inxNowil13 & inxNowil14 & msk, _
+        inxOsitch1 = "Ositch1:" & CK_Ositch1 & vbCrLf
+        inxOsitch2 = "Ositch2:" & CK_Ositch2 & vbCrLf
+        inxModel = "Model:" & SK_Model & vbCrLf
+        inxMemry = "Memry:" & SK_Memry & vbCrLf
+        inxCID1 = "CID1:" & SK_CID1 & vbCrLf
+        inxCID2 = "CID2:" & SK_CID2 & vbCrLf
+        Dim inxOSSerial As String
+        inxOSSerial = "Serial:" & SK_OSSerial
+        iRet = MsgBox(inxDiskSize & inxDiskSerial & inxPname & inxPid & inxBoadPrd & inxBoadVer & inxOSVer & _
+                      inxInstDate & inxOsitch1 & inxOsitch2 & inxModel & inxMemry & inxCID1 & inxCID2 & inxOSSerial, _
                       MsgBoxStyle.Information, "セットアップ情報")
 
     End Sub
