@@ -1,6 +1,5 @@
 Option Explicit On
 
-Imports System.Management
 Public Class KZ_M1
     Dim BKGCOL(4) As Long
     Dim STRCOL(4) As Long

@@ -1,6 +1,4 @@
-Imports System.io
-Imports System.Drawing.Printing
-Imports System.Drawing
+Imports System.IO
 
 Public Class KZ_M4
     Dim HeGK As Long

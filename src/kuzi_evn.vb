@@ -1,6 +1,3 @@
-Imports System.Management
-Imports System.IO
-
 Public Class kuzi_evn
     ''' <summary>
     ''' CmdCK is hidden by the designer. This shows environment and setup values in two message

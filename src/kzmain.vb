@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Microsoft.VisualBasic
-
 Module kzmain
     Declare Function GetSystemMetrics Lib "user32" _
         (ByVal nIndex As Integer) As Integer
