@@ -465,7 +465,7 @@ ErrFile:
 
         Dim MesNo As Long
         MesNo = MsgBox("画像が見つかりません！" & vbCrLf & "再設定してください。", MsgBoxStyle.Critical, "ERROR")
-        Kzmain.ReMoveDirect()
+        kzmain.ReMoveDirect()
         End
     End Sub
 
@@ -1390,7 +1390,7 @@ GoPt3End:
         ' first i whose pass takes more than 200 ms becomes GInt5, and GReach5 gets half of it: i
         ' 12 gives 12 and 6.
         For i = 0 To 100 Step 4
-            F = TimeGetTime()
+            F = timeGetTime()
             PIC1.Left = 0
             PIC1.Top = 0
 
@@ -1405,7 +1405,7 @@ GoPt3End:
                 PIC1.Top = NTop
                 Application.DoEvents()
             Loop
-            TS1 = TimeGetTime()              '念のため
+            TS1 = timeGetTime()              '念のため
             E = TMkeika(F, TS1)
             If E > 200 Then
                 GInt5 = i
@@ -1423,7 +1423,7 @@ Mov11:
         ' This does the same for the sideways slide across one frame width, measured against 300
         ' ms. GReach6 is half the first i that goes over.
         For i = 1 To 100 Step 4
-            F = TimeGetTime()
+            F = timeGetTime()
             PIC2.Left = 0
             PIC2.Top = 0
 
@@ -1439,7 +1439,7 @@ Mov11:
                 Application.DoEvents()
             Loop
             PIC2.Left = 0
-            TS2 = TimeGetTime()              '念のため
+            TS2 = timeGetTime()              '念のため
             E = TMkeika(F, TS2)
             If E > 300 Then
                 GReach6 = Int(0.5 * i)

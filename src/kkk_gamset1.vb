@@ -36,7 +36,7 @@ Public Class kkk_gamset1
         WW = GAM_W
         WH = GAM_H
         ' GMTYPE must be 4, 6, 9, 12 or 16. Any other value leaves SW and SH at zero.
-        Select Case GMTYPE
+        Select Case GmType
             Case 4
                 SW = Int(WW / 2) - 10
                 SH = Int(WH / 2) - 10

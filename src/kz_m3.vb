@@ -54,7 +54,7 @@ Public Class kz_m3
 
     Private Sub kz_m3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The sound is stopped here so no sound outlives the form.
-        Call KuziUty.SNDSTP()
+        Call kuziuty.SndSTP()
     End Sub
 
     Public Shadows Function ShowDialog() As DialogResult
@@ -294,7 +294,7 @@ Public Class kz_m3
 
         For i = 0 To Kind - 1
 
-            pics1(i).Image = System.Drawing.Image.FromFile(pfnm(i))
+            pics1(i).Image = System.Drawing.Image.FromFile(PFNM(i))
 
         Next
 
@@ -723,7 +723,7 @@ L0100:    '10400
         Call 確率ADJ()
 
         If LogUse = True Then
-            Call LOGWRITE()
+            Call LogWrite()
         End If
 
         KeySX = False
@@ -736,7 +736,6 @@ L0100:    '10400
 
     End Sub
     Private Sub MAINROLL()
-        Dim tmp As Boolean
 
         SyoriNo = 1
         開始 = timeGetTime()
@@ -834,7 +833,7 @@ L300:
 
         Me.Cursor = System.Windows.Forms.Cursors.No
         ' FrzTime is in seconds; 2 gives a 2000 ms hold before a new start is accepted.
-        tmp = TMWaitMM(FrzTime * 1000)
+        TMwaitMM(FrzTime * 1000)
         Call MGSet3(NMX)
 
         DRMACT = False

@@ -22,10 +22,10 @@ Module kz_pub
         '1段(主抽選)目
         Kakt1 = 0
 
-        For i = 0 To (kind - 1)
+        For i = 0 To (Kind - 1)
             Kakt1 = Kakt1 + KAK4(i)
 
-            If i = (kind - 1) Then
+            If i = (Kind - 1) Then
                 ' Clamping the running total to 1 on the last category means a Rnd() value in
                 ' [0,1) always picks a category, even when rounding leaves the sum just under 1.
                 If Kakt1 < 1 Then Kakt1 = 1
@@ -67,7 +67,7 @@ Module kz_pub
                 K = Rnd()
 
                 '2段(主抽選)目
-                For i2 As Integer = 0 To (kind - 1)
+                For i2 As Integer = 0 To (Kind - 1)
                     ' The category already drawn is left out, so the total can stay below 1 and K
                     ' can miss every category. In that case the draw is tried again, up to 51
                     ' times.
@@ -100,7 +100,7 @@ Module kz_pub
                 K = Rnd()
 
                 '3段(主抽選)目
-                For i3 As Integer = 0 To (kind - 1)
+                For i3 As Integer = 0 To (Kind - 1)
                     ' Both earlier categories are left out, so this draw can also miss and be
                     ' tried again.
                     If i3 <> SDX And i3 <> SDX2 Then
@@ -148,14 +148,14 @@ Module kz_pub
 
         KcntAll = 0
 
-        For i = 0 To (kind - 1)
+        For i = 0 To (Kind - 1)
             KcntAll = KcntAll + KAK2(i)
         Next i
 
         '当選後の残り設定（ハズレ_自動計算）
         Zansuu = Honsuu - KcntAll
 
-        For i = 0 To (kind - 1)
+        For i = 0 To (Kind - 1)
             If Zansuu < 1 Then
             Else
                 ' This is the remaining wins divided by the remaining draws. For example, 10 wins
@@ -180,14 +180,14 @@ Module kz_pub
         i2 = 0
         i3 = 0
 
-        For i4 = 0 To (kind - 2)
+        For i4 = 0 To (Kind - 2)
             i2 = i2 + KAK3(i4)
             i3 = i3 + KAK4(i4)
         Next i4
 
         'ハズレ抽選時...
-        KAK3(kind - 1) = 1 - i2
-        KAK4(kind - 1) = 1 - i3
+        KAK3(Kind - 1) = 1 - i2
+        KAK4(Kind - 1) = 1 - i3
     End Sub
 
     '当選数の更新（設定変更時対応と初期更新データのため・・・）
@@ -199,9 +199,9 @@ Module kz_pub
     '確率修正
     Private Sub 確率Corre()
 
-        If KAK1(kind - 1) <= KAK2(kind - 1) Then
+        If KAK1(Kind - 1) <= KAK2(Kind - 1) Then
             Kakhen1 = 0
-            For i As Integer = 0 To (kind - 1)
+            For i As Integer = 0 To (Kind - 1)
                 KAK4(i) = KAK3(i)
             Next i
         End If
