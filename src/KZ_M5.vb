@@ -1286,8 +1286,8 @@ GoPt3End:
 
         FWid = 20
 
-        PicW = CLng(GAM_W)
-        PicH = CLng(GAM_H)
+        PicW = GAM_W
+        PicH = GAM_H
 
         Me.BackColor = System.Drawing.ColorTranslator.FromWin32(C7_Win1)
         LB1.ForeColor = System.Drawing.ColorTranslator.FromWin32(C7_Win2)

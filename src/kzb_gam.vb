@@ -16,7 +16,7 @@ Public Class kzb_gam
                 LB2.ForeColor = .Color
                 ' The colour is stored as an OLE value, which the load step reads back with
                 ' FromWin32.
-                Col_Win2 = CInt(System.Drawing.ColorTranslator.ToOle(.Color))
+                Col_Win2 = System.Drawing.ColorTranslator.ToOle(.Color)
             End If
         End With
     End Sub
@@ -35,7 +35,7 @@ Public Class kzb_gam
                 LB1.BackColor = .Color
                 LB2.BackColor = .Color
                 PIC1.BackColor = .Color
-                Col_Win1 = CInt(System.Drawing.ColorTranslator.ToOle(.Color))
+                Col_Win1 = System.Drawing.ColorTranslator.ToOle(.Color)
             End If
         End With
     End Sub

@@ -698,8 +698,8 @@ L0:
         hosa = 0.0!
         hosa2 = 0.0!
         For n = 0 To C1 - 1
-            hosa = hosa + CSng(KAK3(n))
-            hosa2 = hosa2 + CSng(KAK4(n))
+            hosa = hosa + KAK3(n)
+            hosa2 = hosa2 + KAK4(n)
         Next n
 
         ' The last tier takes whatever the others leave, so KAK3 and KAK4 each sum to exactly 1
