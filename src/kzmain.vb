@@ -17,10 +17,10 @@ Module kzmain
         ''' </summary>
         <VBFixedString(5)> Public DRX1 As String   '抽選NO/総数/登録数
         <VBFixedString(2)> Public DR1 As String    '20.02.28
-        <VBFixedString(2)> Public DR2 As String    '姓年齢
-        <VBFixedString(8)> Public DR3 As String    '電話番号
-        <VBFixedString(8)> Public DR4 As String    '郵便番号
-        <VBFixedString(32)> Public DR5 As String   '住所
+        <VBFixedString(2)> Public DR2 As String    'リーチ表示(R2/R3)
+        <VBFixedString(8)> Public DR3 As String    '日付
+        <VBFixedString(8)> Public DR4 As String    '時刻
+        <VBFixedString(32)> Public DR5 As String   '当選区分名
     End Structure
 
     '基本起動データ（631)
