@@ -52,11 +52,11 @@ Public Class Ata_hyo
             Lbbz(i) = Controls.Item(LbCtl2(i))
         Next i
 
-        ' A click on a label does not reach the form's MouseDown, so each label closes the window
-        ' itself.
+        ' A click on a label does not reach the form's MouseUp, so each label closes the window
+        ' itself, on the button's release as the form does.
         For i = 0 To 15
-            AddHandler Lbbx(i).MouseDown, AddressOf Lbbx_MouseDown
-            AddHandler Lbbz(i).MouseDown, AddressOf Lbbz_MouseDown
+            AddHandler Lbbx(i).MouseUp, AddressOf Lbbx_MouseUp
+            AddHandler Lbbz(i).MouseUp, AddressOf Lbbz_MouseUp
         Next i
 
         For i = 0 To 15
@@ -96,11 +96,11 @@ Public Class Ata_hyo
 
     End Sub
 
-    Private Sub Lbbx_MouseDown(sender As Object, e As EventArgs)
+    Private Sub Lbbx_MouseUp(sender As Object, e As EventArgs)
         Dim indx As Integer = kuzisys.CtrlArr.GetIndex(sender, Lbbx)
         Me.Close()
     End Sub
-    Private Sub Lbbz_MouseDown(sender As Object, e As EventArgs)
+    Private Sub Lbbz_MouseUp(sender As Object, e As EventArgs)
         Dim indx As Integer = kuzisys.CtrlArr.GetIndex(sender, Lbbz)
         Me.Close()
     End Sub
@@ -323,7 +323,7 @@ Public Class Ata_hyo
         End If
     End Sub
 
-    Private Sub Ata_hyo_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub Ata_hyo_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
         Me.Close()
 
     End Sub

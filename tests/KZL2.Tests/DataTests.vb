@@ -160,7 +160,7 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub WinnersTableShowsCountsAndDrawn()
+    Public Sub WinnersTableShowsCountsAndDrawnAndClosesOnTheRelease()
         FreshGame()
         KAK2(1) = 1
         Dim f As New Ata_hyo
@@ -168,7 +168,14 @@ Public Class DataTests
         Assert.Equal("２等", f.HYO1.Text)
         Assert.Equal("   2 (   1)", f.HYY1.Text)
         Assert.False(f.HYO3.Visible)
-        f.Close()
+        ' A right click closes it on the release: the press alone, on the form or a label, does not.
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim right As New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)
+        GetType(Control).GetMethod("OnMouseDown", flags).Invoke(f, {right})
+        GetType(Control).GetMethod("OnMouseDown", flags).Invoke(f.HYO1, {right})
+        Assert.False(f.IsDisposed)
+        GetType(Control).GetMethod("OnMouseUp", flags).Invoke(f.HYY1, {right})
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>
